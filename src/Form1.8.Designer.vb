@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lb_tr1 As System.Windows.Forms.Label
+    Friend WithEvents lb_tr2 As System.Windows.Forms.Label
+    Friend WithEvents lb_shema As System.Windows.Forms.Label
+    Friend WithEvents lb_shemaizpis As System.Windows.Forms.Label
+    Friend WithEvents lb_stevec_no_crlf As System.Windows.Forms.Label
+    Friend WithEvents lb_stevec_no_lrc As System.Windows.Forms.Label
+    Friend WithEvents btn_beristatistiko As System.Windows.Forms.Button
+    Friend WithEvents pb_statistika As System.Windows.Forms.ProgressBar
+    Friend WithEvents Chart2 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents chk_t8_stat As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t7_stat As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t6_stat As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t5_stat As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t4_stat As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t3_stat As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t2_stat As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t1_stat As System.Windows.Forms.CheckBox
+    Friend WithEvents mnfileopen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnfilesave As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents pn_graf As System.Windows.Forms.Panel
+    Friend WithEvents tb_imelogfile As System.Windows.Forms.TextBox
+    Friend WithEvents tb_logfile As System.Windows.Forms.TextBox
+    Friend WithEvents btn_browselogfile As System.Windows.Forms.Button
+    Friend WithEvents btn_clearchart As System.Windows.Forms.Button
+    Friend WithEvents chb_logfile As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_t1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents pn_izhodi As System.Windows.Forms.Panel
+    Friend WithEvents lb_sr0 As System.Windows.Forms.Label
+    Friend WithEvents lb_sr9 As System.Windows.Forms.Label
+    Friend WithEvents lb_sr8 As System.Windows.Forms.Label
+    Friend WithEvents lb_sr7 As System.Windows.Forms.Label
+    Friend WithEvents lb_sr6 As System.Windows.Forms.Label
+    Friend WithEvents lb_sr5 As System.Windows.Forms.Label
+    Friend WithEvents lb_sr4 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,207 @@
+Imports System.Windows.Forms
+Imports System.Drawing.Printing
+Imports System.Runtime.InteropServices.Marshal
+Imports System.Data.Sql
+Imports System.Threading
+Imports System.Media
+Imports System.Net.Sockets
+Imports System.Runtime.InteropServices
+Imports System.ComponentModel
+Imports System.Net
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents pic_r4_rocno As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_r3_rocno As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_r1_rocno As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_r2_rocno As System.Windows.Forms.PictureBox
+    Friend WithEvents lb_pwm9 As System.Windows.Forms.Label
+    Friend WithEvents pic_r9_rocno As System.Windows.Forms.PictureBox
+    Friend WithEvents pic_r0_rocno As System.Windows.Forms.PictureBox
+    Friend WithEvents ImgListShemaKSF As System.Windows.Forms.ImageList
+    Friend WithEvents btn_on_off As System.Windows.Forms.Button
+    Friend WithEvents pn_servis As System.Windows.Forms.Panel
+    Friend WithEvents btn_servis_mode2 As System.Windows.Forms.Button
+    Friend WithEvents btn_servis_mode1 As System.Windows.Forms.Button
+    Friend WithEvents chk_r10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_r9 As System.Windows.Forms.CheckBox
+    Friend WithEvents lbip As System.Windows.Forms.Label
+    Friend WithEvents tb_ip As System.Windows.Forms.TextBox
+    Friend WithEvents tb_socket As System.Windows.Forms.TextBox
+    Friend WithEvents btn_tcp_connect As System.Windows.Forms.Button
+    Friend WithEvents pn_tcp As System.Windows.Forms.Panel
+    Friend WithEvents cmb_frekv_log As System.Windows.Forms.ComboBox
+    Friend WithEvents btn_stat_export As System.Windows.Forms.Button
+    Friend WithEvents btn_berigorilnik As System.Windows.Forms.Button
+    ''' <summary>
+    ''' The unqualified type names here resolve through Imports System.Windows.Forms. Removing that
+    ''' import breaks these declarations.
+    ''' </summary>
+    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+    Friend WithEvents chb_datetofile As System.Windows.Forms.CheckBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lb_time1 As System.Windows.Forms.Label
+    Friend WithEvents chb_porttofile As System.Windows.Forms.CheckBox
+    Friend WithEvents lb_mocelek As System.Windows.Forms.Label
+    Friend WithEvents btn_tcp_con_online As System.Windows.Forms.Button
+    Friend WithEvents btn_berienergijo As System.Windows.Forms.Button
+    Friend WithEvents btn_zoom_stat As System.Windows.Forms.Button
+    Friend WithEvents btn_servis_reset_energija As System.Windows.Forms.Button
+    Friend WithEvents pn_editpar2 As Panel
+    Friend WithEvents btn_skrij_pn As Button
+    Friend WithEvents DGView2 As DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
+    Friend WithEvents Button1 As Button
+
+    ''' <summary>
+    ''' Class fields start at 0, False or Nothing until code sets them, so the first read sees those
+    ''' values.
+    ''' </summary>
+    Private port_status As Integer
+    Private tip_oddaje As Integer
+    Private korak_oddaje As Integer
+    Private podkorak_oddaje As Integer
+    Private korak_config As Integer
+    ''' <summary>
+    ''' Declared as the untyped Array class, so elements are read as Object. They need a cast before
+    ''' any string or number operation.
+    ''' </summary>
+    Private comPorts As Array
+    ''' <summary>
+    ''' Short holds only -32768 to 32767. Assigning a larger Integer throws OverflowException.
+    ''' </summary>
+    Private brisanje_grid As Short
+    Private go_online As Short
+    Private prg_vpisi As Short
+    Private dan_vpisi As Short
+    Private m_beri_programe As Short
+    Private m_hsparam_shema As Short
+    ''' <summary>
+    ''' String fields start as Nothing, not "". Concatenating with &amp; treats Nothing as empty,
+    ''' but calling Length or Substring on it throws NullReferenceException.
+    ''' </summary>
+    Private oddaja As String
+    Private tcpsprejem As String
+    Private tcp_modbus_in As String
+    Private form_load As Boolean
+    Private sprememba_hsparam As Boolean
+    Private refresh_graf As Boolean
+    Private scan_portov As Boolean
+    Private savedport As String
+    Private izbrani_par As Integer
+    Private old_shema As Integer
+    Private izbrani_opis_cakaj As Integer
+    Private cas_mod_interval As Integer
+    Private opis_parametra As String()
+    ''' <summary>
+    ''' Each modbus_* field has an *_online twin for function, start, length, address and send text.
+    ''' A value written to one set must not be read back from the other.
+    ''' </summary>
+    Private modbus_funkcija As Integer
+    Private modbus_funkcija_online As Integer
+    Private modbus_start As Integer
+    Private modbus_start_online As Integer
+    Private modbus_dolzina As Integer
+    Private modbus_dolzina_online As Integer
+    Private modbus_naslov As Integer
+    Private modbus_naslov_online As Integer
+    Private mod_send As String
+    Private mod_send_online As String
+    Private mod_recieve As String
+    Private tick_05s As Boolean
+    Private zahteva_sim As Integer
+    Private izklop_sim As Integer
+    Private m_beri_param As Integer
+    Private zahteva_online As Integer
+    Private online As Integer
+    Private m_beri_param_online As Integer
+    Private log_buf As String()
+    Private log_index As Integer
+    ''' <summary>
+    ''' Counters held in Integer. Visual Basic checks arithmetic by default, so adding 1 past
+    ''' 2,147,483,647 throws OverflowException instead of wrapping.
+    ''' </summary>
+    Private stevec_no_crlr As Integer
+    Private stevec_no_lrc As Integer
+    Private korak_statistika As Integer
+    ''' <summary>
+    ''' A two-dimensional array. Its bounds are fixed only when it is created or ReDim'd. ReDim
+    ''' Preserve can change only the last dimension.
+    ''' </summary>
+    Private stat_temp As Integer(,)
+    Private oldday As Integer
+    Private oldpoz As Integer
+    Private oldtipka As Integer
+    Private vpis_status As Integer
+    Private krog_vpisan As Integer
+    Private chart1_num_points As Integer
+    Private sekunda_reg As Integer
+    Private m_beri_uro As Boolean
+
+    ''' <summary>
+    ''' Each value from 1 to 131072 is a distinct power of two, so each takes its own bit of one
+    ''' Integer. A new flag must use a bit no other flag uses, for example 262144, and stay below
+    ''' 2^31 to fit in an Integer.
+    ''' </summary>
+    Private Const BERI_STATUS As Integer = 1
+    Private Const VPIS_K1_ONLINE As Integer = 2
+    Private Const VPISI_URO As Integer = 4
+    Private Const VPIS_SGC_ONLINE1 As Integer = 16
+    Private Const BERI_PROGRAME As Integer = 32
+    Private Const VPIS_PROGRAMA As Integer = 64
+    Private Const BERI_PARAMETRE As Integer = 128
+    Private Const VPIS_PARAMETRA As Integer = 256
+    Private Const BERI_OPIS_PARAMETRA As Integer = 512
+    Private Const BERI_STATISTIKO As Integer = 1024
+    Private Const BERI_NAPAKE As Integer = 2048
+    Private Const BERI_OPOZORILA As Integer = 4096
+    Private Const BERI_OBRATCASE As Integer = 8192
+    Private Const VPIS_PARAMETROV As Integer = 16384
+    Private Const VPIS_ROCNO As Integer = 32768
+    Private Const VPIS_SERVIS As Integer = 65536
+    Private Const VPIS_ON_OFF As Integer = 131072
+    ''' <summary>
+    ''' 101 to 104 are not single bits. 101 is 64 + 32 + 4 + 1, so it shares bits with
+    ''' VPIS_PROGRAMA, BERI_PROGRAME, VPISI_URO and BERI_STATUS. These four must be compared for
+    ''' equality, never ORed into or tested with And against a mask built from the flags above.
+    ''' </summary>
+    Private Const BERI_TIPALA As Integer = 101
+    Private Const VPIS_TIPALA As Integer = 102
+    Private Const IZKLOP_TIPALA As Integer = 103
+    Private Const VPIS_KROGA As Integer = 104
+    ''' <summary>
+    ''' Interval values in milliseconds for a Windows Forms Timer. The RS-485 figures are longer
+    ''' than the USB ones: 800 against 350 for requests and 1300 against 500 for online polling. In
+    ''' each pair the online value is the larger one.
+    ''' </summary>
+    Private Const TIME_MODBUS_INTERVAL_USB As Integer = 350
+    Private Const TIME_ONLINE_INTERVAL_USB As Integer = 500
+    Private Const TIME_MODBUS_INTERVAL_485 As Integer = 800
+    Private Const TIME_ONLINE_INTERVAL_485 As Integer = 1300
+
+    ''' <summary>
+    ''' These arrays, like opis_parametra, log_buf and stat_temp, are Nothing until assigned.
+    ''' Indexing one before then throws NullReferenceException.
+    ''' </summary>
+    Private sheme_wdc As String()
+    Private sheme_ksf As String()
+    Private maske_wdc As Short()
+    Private sheme_sgc As String()
+    Private sheme_wxd As String()
+    Private log_frekvenca As Short()
+    ''' <summary>
+    ''' _ServerAddress is Nothing until an address is assigned, so connecting before then has no
+    ''' target.
+    ''' </summary>
+    Private _Connection As TcpConnectionInfo
+    Private _ServerAddress As IPAddress
+End Class
