@@ -600,7 +600,6 @@ Partial Class Form1
         '
         'SerialPort1
         '
-        Me.SerialPort1.DiscardNull = True
         Me.SerialPort1.DtrEnable = True
         Me.SerialPort1.ReadBufferSize = VPIS_PARAMETROV
         Me.SerialPort1.ReadTimeout = 2000

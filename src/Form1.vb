@@ -204,4 +204,87 @@ Partial Public Class Form1
     ''' </summary>
     Private _Connection As TcpConnectionInfo
     Private _ServerAddress As IPAddress
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        form_load = True
+        log_frekvenca = New Short() {1, 2, 5, 10, 15, 30, 60, 120, 300, 600, 900, 1800}
+        jezik = My.Settings.saved_jezik
+        savedport = My.Settings.saved_port
+        pn_tcp.Visible = My.Settings.saved_tcpip
+        tb_ip.Text = My.Settings.saved_ipnaslov
+        tb_socket.Text = My.Settings.saved_tcpport
+        tb_logfile.Text = My.Settings.saved_logpath
+        tb_imelogfile.Text = My.Settings.saved_logfilename
+        chb_logfile.Checked = My.Settings.saved_writelog
+        chb_datetofile.Checked = My.Settings.saved_datetofile
+        chb_porttofile.Checked = My.Settings.saved_porttofile
+        cmb_frekv_log.SelectedIndex = My.Settings.saved_flog
+        comPorts = IO.Ports.SerialPort.GetPortNames()
+        ComboPorts.Items.AddRange(CType(comPorts, Object()))
+        menjaj_jezik()
+        form_load = False
+    End Sub
+
+    Private Sub mnjezik_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnangleski.Click, mnnemski.Click, mnfrancoski.Click, mnnizozemski.Click, mnitalijanski.Click, mnslovenski.Click
+        If sender Is mnnemski Then
+            jezik = JEZIK_DEU
+        ElseIf sender Is mnfrancoski Then
+            jezik = JEZIK_FRA
+        ElseIf sender Is mnnizozemski Then
+            jezik = JEZIK_NIZ
+        ElseIf sender Is mnitalijanski Then
+            jezik = JEZIK_ITA
+        ElseIf sender Is mnslovenski Then
+            jezik = JEZIK_SLO
+        Else
+            jezik = JEZIK_ENG
+        End If
+        menjaj_jezik()
+    End Sub
+
+    Private Sub mnsavesettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnsavesettings.Click
+        My.Settings.saved_jezik = jezik
+        My.Settings.saved_port = savedport
+        My.Settings.saved_tcpip = pn_tcp.Visible
+        My.Settings.saved_ipnaslov = tb_ip.Text
+        My.Settings.saved_tcpport = tb_socket.Text
+        My.Settings.saved_logpath = tb_logfile.Text
+        My.Settings.saved_logfilename = tb_imelogfile.Text
+        My.Settings.saved_writelog = chb_logfile.Checked
+        My.Settings.saved_datetofile = chb_datetofile.Checked
+        My.Settings.saved_porttofile = chb_porttofile.Checked
+        My.Settings.saved_flog = cmb_frekv_log.SelectedIndex
+        My.Settings.Save()
+    End Sub
+
+    Private Sub mnvizitka_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnvizitka.Click
+        MsgBox(My.Application.Info.ProductName & vbCrLf & "v" & My.Application.Info.Version.ToString(), MsgBoxStyle.Information, mnvizitka.Text.Replace("&", ""))
+    End Sub
+
+    Private Sub mnizhod_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnizhod.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the parameter descriptions for the language in jezik from opisi/opisi_*.txt beside the
+    ''' program, line n describing parameter n, and shows the selected parameter's one again.
+    ''' </summary>
+    Private Sub odpri_datoteko_opisov()
+        Dim ime As String
+        If jezik = JEZIK_SLO Then
+            ime = "opisi_slo.txt"
+        ElseIf jezik = JEZIK_DEU Then
+            ime = "opisi_deu.txt"
+        ElseIf jezik = JEZIK_FRA Then
+            ime = "opisi_fra.txt"
+        ElseIf jezik = JEZIK_NIZ Then
+            ime = "opisi_niz.txt"
+        ElseIf jezik = JEZIK_ITA Then
+            ime = "opisi_ita.txt"
+        Else
+            ime = "opisi_eng.txt"
+        End If
+        opis_parametra = IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "opisi", ime))
+        If izbrani_par < opis_parametra.Length AndAlso DGView1.Rows.Count > 0 Then lbopis.Text = opis_parametra(izbrani_par)
+    End Sub
 End Class
