@@ -187,6 +187,21 @@ Partial Public Class Form1
     Private Const TIME_ONLINE_INTERVAL_USB As Integer = 500
     Private Const TIME_MODBUS_INTERVAL_485 As Integer = 800
     Private Const TIME_ONLINE_INTERVAL_485 As Integer = 1300
+    ''' <summary>
+    ''' Pending requests: an Or of the single-bit flags above, served lowest bit first; tip_oddaje
+    ''' holds the one being served.
+    ''' </summary>
+    Private zahteve As Integer
+    Private stevec_ponovitev As Integer
+    ''' <summary>
+    ''' The connect sequence's read of type, version and scheme.
+    ''' </summary>
+    Private Const BERI_TIP As Integer = 262144
+    ''' <summary>
+    ''' Registers in one frame, and how often a frame without a good answer is sent.
+    ''' </summary>
+    Private Const MODBUS_BLOK As Integer = 60
+    Private Const MODBUS_POSKUSI As Integer = 3
 
     ''' <summary>
     ''' These arrays, like opis_parametra, log_buf and stat_temp, are Nothing until assigned.
@@ -221,6 +236,8 @@ Partial Public Class Form1
         cmb_frekv_log.SelectedIndex = My.Settings.saved_flog
         comPorts = IO.Ports.SerialPort.GetPortNames()
         ComboPorts.Items.AddRange(CType(comPorts, Object()))
+        modbus_naslov = 1
+        Timer_scan_port.Enabled = Not My.Settings.saved_tcpip
         menjaj_jezik()
         form_load = False
     End Sub
