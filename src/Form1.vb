@@ -236,6 +236,7 @@ Partial Public Class Form1
         cmb_frekv_log.SelectedIndex = My.Settings.saved_flog
         comPorts = IO.Ports.SerialPort.GetPortNames()
         ComboPorts.Items.AddRange(CType(comPorts, Object()))
+        ComboPorts.Text = savedport
         modbus_naslov = 1
         Timer_scan_port.Enabled = Not My.Settings.saved_tcpip
         menjaj_jezik()
