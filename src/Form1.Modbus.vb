@@ -25,13 +25,7 @@ Partial Public Class Form1
     ''' the saved or chosen port; after a failure savedport moves on to the next one.
     ''' </summary>
     Private Sub Timer_scan_port_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_scan_port.Tick
-        Dim porti = IO.Ports.SerialPort.GetPortNames()
-        Array.Sort(porti)
-        If String.Join(",", porti) <> String.Join(",", CType(comPorts, String())) Then
-            comPorts = porti
-            ComboPorts.Items.Clear()
-            ComboPorts.Items.AddRange(porti)
-        End If
+        osvezi_porte()
         If port_status <> 0 OrElse ComboPorts.Items.Count = 0 Then Exit Sub
         ComboPorts.SelectedIndex = Math.Max(ComboPorts.Items.IndexOf(savedport), 0)
         savedport = ComboPorts.Text
@@ -44,6 +38,18 @@ Partial Public Class Form1
         End Try
         usbport = je_usb(savedport)
         zacni_povezavo(True)
+    End Sub
+
+    ''' <summary>
+    ''' Lists the machine's serial ports (comPorts) in ComboPorts when they have changed.
+    ''' </summary>
+    Private Sub osvezi_porte()
+        Dim porti = IO.Ports.SerialPort.GetPortNames()
+        Array.Sort(porti)
+        If comPorts IsNot Nothing AndAlso String.Join(",", porti) = String.Join(",", CType(comPorts, String())) Then Exit Sub
+        comPorts = porti
+        ComboPorts.Items.Clear()
+        ComboPorts.Items.AddRange(porti)
     End Sub
 
     Private Sub ComboPorts_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboPorts.SelectionChangeCommitted
@@ -79,10 +85,6 @@ Partial Public Class Form1
     Private Sub zacni_povezavo(ByVal s_konfiguracijo As Boolean)
         Timer_modbus.Interval = If(usbport = 1, TIME_MODBUS_INTERVAL_USB, TIME_MODBUS_INTERVAL_485)
         Timer_online.Interval = If(usbport = 1, TIME_ONLINE_INTERVAL_USB, TIME_ONLINE_INTERVAL_485)
-        korak_oddaje = 0
-        tip_oddaje = 0
-        zahteve = 0
-        zahteva_online = 0
         modbus_naslov_online = modbus_naslov
         modbus_funkcija_online = 3
         modbus_start_online = MODREG_WARN_ERR
@@ -108,6 +110,7 @@ Partial Public Class Form1
         korak_oddaje = 0
         tip_oddaje = 0
         zahteve = 0
+        zahteva_online = 0
         If _Connection IsNot Nothing Then _Connection.Close()
         _Connection = Nothing
         If SerialPort1.IsOpen Then
@@ -166,10 +169,8 @@ Partial Public Class Form1
                 stevec_ponovitev += 1
                 If stevec_ponovitev >= MODBUS_POSKUSI Then
                     prekini_povezavo()
-                ElseIf korak_oddaje = 1 Then
-                    mod_send = poslji_okvir(modbus_naslov, modbus_funkcija, modbus_start, modbus_dolzina, 1)
                 Else
-                    mod_send_online = poslji_okvir(modbus_naslov_online, modbus_funkcija_online, modbus_start_online, modbus_dolzina_online, 2)
+                    oddaj(If(korak_oddaje = 1, mod_send, mod_send_online), korak_oddaje)
                 End If
                 Exit Sub
             End If
@@ -211,7 +212,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Builds the frame for function funkcija over dolzina registers from start at slave naslov (the
-    ''' values to write come from modbus_registri), sends it, marks it out as korak and returns it.
+    ''' values to write come from modbus_registri), sends it as korak and returns it.
     ''' </summary>
     Private Function poslji_okvir(ByVal naslov As Integer, ByVal funkcija As Integer, ByVal start As Integer, ByVal dolzina As Integer, ByVal korak As Integer) As String
         Dim hex = naslov.ToString("X2") & funkcija.ToString("X2") & start.ToString("X4")
@@ -227,6 +228,15 @@ Partial Public Class Form1
             Next
         End If
         Dim okvir = ":" & hex & izracunaj_lrc(hex).ToString("X2") & vbCrLf
+        oddaj(okvir, korak)
+        Return okvir
+    End Function
+
+    ''' <summary>
+    ''' Sends a frame over the open link and marks it out as korak (1: a request's, 2: the online
+    ''' poll's), dropping what came late for the frame before.
+    ''' </summary>
+    Private Sub oddaj(ByVal okvir As String, ByVal korak As Integer)
         beri_povezavo()
         mod_recieve = ""
         korak_oddaje = korak
@@ -239,8 +249,7 @@ Partial Public Class Form1
         Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is InvalidOperationException
             ' The link is gone: the frame goes unanswered and is sent again.
         End Try
-        Return okvir
-    End Function
+    End Sub
 
     ''' <summary>
     ''' The text that has come over the open link since the last call.

@@ -234,8 +234,7 @@ Partial Public Class Form1
         chb_datetofile.Checked = My.Settings.saved_datetofile
         chb_porttofile.Checked = My.Settings.saved_porttofile
         cmb_frekv_log.SelectedIndex = My.Settings.saved_flog
-        comPorts = IO.Ports.SerialPort.GetPortNames()
-        ComboPorts.Items.AddRange(CType(comPorts, Object()))
+        osvezi_porte()
         ComboPorts.Text = savedport
         modbus_naslov = 1
         Timer_scan_port.Enabled = Not My.Settings.saved_tcpip
