@@ -260,6 +260,7 @@ Partial Public Class Form1
                 tcpsprejem = _Connection.Receive()
                 Return tcpsprejem
             End If
+            If SerialPort1.BytesToRead = 0 Then Return ""
             Return SerialPort1.ReadExisting()
         Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is InvalidOperationException
             Return ""
