@@ -169,6 +169,9 @@ Public Class Dod_funkcija
         End If
         ' Holiday dates are limited to the range from tomorrow up to one year ahead. This range is
         ' set before any SetDate call below.
+        ' Mono's MonthCalendar refuses a MinDate above its selection (.NET moves the selection), so
+        ' the selection first moves past it.
+        cal_pocitnice.SetDate(DateAdd(DateInterval.Day, 2, Now()))
         cal_pocitnice.MinDate = DateAdd(DateInterval.Day, 1, Now())
         cal_pocitnice.MaxDate = DateAdd(DateInterval.Year, 1, Now())
         Dim datum As DateTime = Now()

@@ -111,6 +111,7 @@ Partial Public Class Form1
         tip_oddaje = 0
         zahteve = 0
         zahteva_online = 0
+        krog_vpisan = 0
         If _Connection IsNot Nothing Then _Connection.Close()
         _Connection = Nothing
         If SerialPort1.IsOpen Then
@@ -140,13 +141,34 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub obseg_zahteve(ByVal zahteva As Integer, ByRef funkcija As Integer, ByRef start As Integer, ByRef dolzina As Integer)
         funkcija = 3
-        If zahteva = BERI_TIP Then
-            start = MODREG_TIP_REG
-            dolzina = 3
-        ElseIf zahteva = BERI_STATUS Then
-            start = 0
-            dolzina = 30
-        End If
+        Select Case zahteva
+            Case BERI_TIP
+                start = MODREG_TIP_REG
+                dolzina = 3
+            Case BERI_STATUS
+                start = 0
+                dolzina = 30
+            Case VPIS_K1_ONLINE, VPIS_SGC_ONLINE1
+                ' The operating registers that differ from those read, from the first to the last.
+                start = MODREG_K1_PREK_PRG
+                dolzina = 0
+                For r = MODREG_K1_PREK_PRG To If(zahteva = VPIS_K1_ONLINE, MODREG_SV_DODATNA, MODREG_K2_DOD_TEMP)
+                    If modbus_registri(r) <> read_modbus_registri(r) Then
+                        If dolzina = 0 Then start = r
+                        dolzina = r - start + 1
+                    End If
+                Next
+                funkcija = If(dolzina = 1, 6, 16)
+            Case BERI_PROGRAME, VPIS_PROGRAMA
+                start = 700 + 42 * prg_editiraj
+                dolzina = 42
+                If zahteva = VPIS_PROGRAMA Then funkcija = 16
+            Case VPIS_KROGA
+                ' The temporary mode of circuit krog_vpisan.
+                start = If(Math.Abs(krog_vpisan) = 2, MODREG_K2_DODATNA, MODREG_K1_DODATNA)
+                dolzina = 3
+                funkcija = 16
+        End Select
     End Sub
 
     ''' <summary>
@@ -181,8 +203,16 @@ Partial Public Class Form1
 
         stevec_ponovitev = 0
         If tip_oddaje = 0 Then
-            tip_oddaje = zahteve And -zahteve
             podkorak_oddaje = 0
+            If krog_vpisan > 0 Then
+                ' 101 to 104 are no bits of zahteve: krog_vpisan asks for VPIS_KROGA and turns
+                ' negative while it is served.
+                tip_oddaje = VPIS_KROGA
+                krog_vpisan = -krog_vpisan
+            Else
+                tip_oddaje = zahteve And -zahteve
+                zahteve = zahteve And Not tip_oddaje
+            End If
             If tip_oddaje = 0 Then
                 If zahteva_online = 1 Then mod_send_online = poslji_okvir(modbus_naslov_online, modbus_funkcija_online, modbus_start_online, modbus_dolzina_online, 2)
                 Exit Sub
@@ -192,7 +222,6 @@ Partial Public Class Form1
         obseg_zahteve(tip_oddaje, funkcija, start, dolzina)
         If podkorak_oddaje * MODBUS_BLOK >= dolzina Then
             Dim koncana = tip_oddaje
-            zahteve = zahteve And Not koncana
             tip_oddaje = 0
             oddaja_koncana(koncana)
             Exit Sub
@@ -318,22 +347,34 @@ Partial Public Class Form1
     ''' What follows a request once all its frames are answered.
     ''' </summary>
     Private Sub oddaja_koncana(ByVal zahteva As Integer)
-        If zahteva = BERI_TIP Then
-            tip_regulatorja = (modbus_registri(MODREG_TIP_REG) And &HFFFF) \ 256
-            podtip_regulatorja = modbus_registri(MODREG_TIP_REG) And &HFF
-            lb_tipverzija.Text = tip_regulatorja & "." & podtip_regulatorja & "   v" & Format(modbus_registri(MODREG_TIP_REG + 1) / 100, "0.00")
-            pokazi_shemo()
-            Dim krogi As Boolean = (tip_regulatorja = 0)
-            gr_krog1.Visible = krogi
-            gr_krog2.Visible = krogi
-            gr_svoda.Visible = krogi
-            gr_sgc1.Visible = Not krogi
-            pbar_zagon.Value = pbar_zagon.Maximum
-            korak_config = 0
-            port_status = 2
-            omogoci_panele(True)
-            zahteve = zahteve Or BERI_STATUS
-        End If
+        Select Case zahteva
+            Case BERI_TIP
+                tip_regulatorja = (modbus_registri(MODREG_TIP_REG) And &HFFFF) \ 256
+                podtip_regulatorja = modbus_registri(MODREG_TIP_REG) And &HFF
+                lb_tipverzija.Text = tip_regulatorja & "." & podtip_regulatorja & "   v" & Format(modbus_registri(MODREG_TIP_REG + 1) / 100, "0.00")
+                pokazi_shemo()
+                Dim krogi As Boolean = (tip_regulatorja = 0)
+                gr_krog1.Visible = krogi
+                gr_krog2.Visible = krogi
+                gr_svoda.Visible = krogi
+                gr_sgc1.Visible = Not krogi
+                pbar_zagon.Value = pbar_zagon.Maximum
+                korak_config = 0
+                port_status = 2
+                omogoci_panele(True)
+                zahteve = zahteve Or BERI_STATUS
+            Case BERI_STATUS
+                pokazi_status()
+                cmd_vpisi_status.Enabled = False
+            Case VPIS_K1_ONLINE, VPIS_SGC_ONLINE1
+                zahteve = zahteve Or BERI_STATUS
+            Case VPIS_KROGA
+                ' Asked again while it was served, it stays asked.
+                If krog_vpisan < 0 Then krog_vpisan = 0
+                zahteve = zahteve Or BERI_STATUS
+            Case BERI_PROGRAME
+                uredi_program()
+        End Select
     End Sub
 
     ''' <summary>

@@ -189,7 +189,8 @@ Partial Public Class Form1
     Private Const TIME_ONLINE_INTERVAL_485 As Integer = 1300
     ''' <summary>
     ''' Pending requests: an Or of the single-bit flags above, served lowest bit first; tip_oddaje
-    ''' holds the one being served.
+    ''' holds the one being served, taken out of zahteve as it starts, so that one asked again
+    ''' meanwhile is served again.
     ''' </summary>
     Private zahteve As Integer
     Private stevec_ponovitev As Integer

@@ -64,6 +64,8 @@ Public Class Time_prog
     Private Sub Time_prog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.DoubleBuffered = True
+        ' Mono's ToolTip timer refuses the interval 0 that AutomaticDelay 0 gives AutoPopDelay.
+        ToolTip2.AutoPopDelay = 5000
 
         If globalni.usbport = 1 Then
             Timer_start.Interval = 2500

@@ -1,3 +1,5 @@
+Imports ZALVATIA
+
 ' Helpers for tests that drive the main window as the program creates it.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -20,5 +22,57 @@ Module Okno
         Loop
         Return pogoj()
     End Function
+
+    ''' <summary>Starts the regulator stand-in on a free port with the given registers.</summary>
+    Function ZazeniRegulator(ParamArray ByVal registri As String()) As Integer
+        Dim datoteka = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(datoteka, registri)
+        Return Regulator.Regulator.Zazeni(0, datoteka, 1)
+    End Function
+
+    Function PoveziTcp(ByVal port As Integer) As Form1
+        ZALVATIA.My.MySettings.Default.saved_tcpip = True
+        Dim f = Odpri()
+        f.tb_ip.Text = "127.0.0.1"
+        f.tb_socket.Text = port.ToString()
+        f.btn_tcp_connect.PerformClick()
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Runs preizkus on Form1 connected over TCP to the stand-in with these registers, then closes
+    ''' both.
+    ''' </summary>
+    Sub Povezan(ByVal registri As String(), ByVal preizkus As Action(Of Form1))
+        Dim f = PoveziTcp(ZazeniRegulator(registri))
+        Try
+            Assert.True(Cakaj(Function() Not f.pn_zagon.Visible))
+            preizkus(f)
+        Finally
+            f.Close()
+            Regulator.Regulator.Ustavi()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs akcija once on the open form of type T when pogoj holds for it; a timer looks, so it runs
+    ''' inside a modal dialog's loop too.
+    ''' </summary>
+    Sub NaDialogu(Of T As Form)(ByVal pogoj As Func(Of T, Boolean), ByVal akcija As Action(Of T))
+        Dim ura As New Timer With {.Interval = 100}
+        AddHandler ura.Tick,
+            Sub()
+                Dim okno = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                If okno Is Nothing OrElse Not pogoj(okno) Then Exit Sub
+                ura.Stop()
+                akcija(okno)
+            End Sub
+        ura.Start()
+    End Sub
+
+    ''' <summary>A mouse button pressed on a control, as a click by the user raises it.</summary>
+    Sub Pritisni(ByVal kontrola As Control, ByVal gumb As MouseButtons)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kontrola, {New MouseEventArgs(gumb, 1, 1, 1, 0)})
+    End Sub
 
 End Module

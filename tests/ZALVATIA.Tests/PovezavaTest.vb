@@ -4,22 +4,6 @@ Imports ZALVATIA
 
 Public Class PovezavaTest
 
-    ''' <summary>Starts the regulator stand-in on a free port with the given registers.</summary>
-    Private Function ZazeniRegulator(ParamArray ByVal registri As String()) As Integer
-        Dim datoteka = IO.Path.GetTempFileName()
-        IO.File.WriteAllLines(datoteka, registri)
-        Return Regulator.Regulator.Zazeni(0, datoteka, 1)
-    End Function
-
-    Private Function PoveziTcp(ByVal port As Integer) As Form1
-        ZALVATIA.My.MySettings.Default.saved_tcpip = True
-        Dim f = Odpri()
-        f.tb_ip.Text = "127.0.0.1"
-        f.tb_socket.Text = port.ToString()
-        f.btn_tcp_connect.PerformClick()
-        Return f
-    End Function
-
     <Theory>
     <InlineData(2, 12, "403ar", False)>
     <InlineData(2561, 10, "402r", True)>
