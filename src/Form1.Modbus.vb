@@ -163,6 +163,17 @@ Partial Public Class Form1
                 start = 700 + 42 * prg_editiraj
                 dolzina = 42
                 If zahteva = VPIS_PROGRAMA Then funkcija = 16
+            Case BERI_PARAMETRE
+                start = MODREG_PARAMETRI
+                dolzina = 4 * STEVILO_PARAMETROV
+            Case VPIS_PARAMETRA
+                start = MODREG_PARAMETRI + izbrani_par
+                dolzina = 1
+                funkcija = 6
+            Case VPIS_PARAMETROV
+                start = MODREG_PARAMETRI
+                dolzina = DGView1.Rows.Count
+                funkcija = 16
             Case VPIS_KROGA
                 ' The temporary mode of circuit krog_vpisan.
                 start = If(Math.Abs(krog_vpisan) = 2, MODREG_K2_DODATNA, MODREG_K1_DODATNA)
@@ -220,6 +231,11 @@ Partial Public Class Form1
         End If
         Dim funkcija, start, dolzina As Integer
         obseg_zahteve(tip_oddaje, funkcija, start, dolzina)
+        If tip_oddaje = BERI_PARAMETRE Then
+            pbbranjepar.Maximum = dolzina
+            pbbranjepar.Value = Math.Min(podkorak_oddaje * MODBUS_BLOK, dolzina)
+            pbbranjepar.Visible = pbbranjepar.Value < dolzina
+        End If
         If podkorak_oddaje * MODBUS_BLOK >= dolzina Then
             Dim koncana = tip_oddaje
             tip_oddaje = 0
@@ -237,6 +253,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timer_online_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_online.Tick
         zahteva_online = 1
+        If DGView1.CurrentRow IsNot Nothing AndAlso DGView1.CurrentRow.Index <> izbrani_par Then izberi_parameter(DGView1.CurrentRow.Index)
     End Sub
 
     ''' <summary>
@@ -374,16 +391,30 @@ Partial Public Class Form1
                 zahteve = zahteve Or BERI_STATUS
             Case BERI_PROGRAME
                 uredi_program()
+            Case BERI_PARAMETRE
+                napolni_grid()
+            Case VPIS_PARAMETRA, VPIS_PARAMETROV
+                zahteve = zahteve Or BERI_PARAMETRE
         End Select
     End Sub
 
     ''' <summary>
-    ''' Shows the hydraulic scheme in MODREG_SHEMA from the image list of the regulator's type; the
-    ''' scheme's name is its image's key ("shema401ar.bmp" is 401ar, "64_shema201.bmp" is 201).
+    ''' Shows the hydraulic scheme in MODREG_SHEMA.
     ''' </summary>
     Private Sub pokazi_shemo()
+        Dim ime As String = Nothing
+        lb_picshema.Image = slika_sheme(modbus_registri(MODREG_SHEMA), ime)
+        lb_shema.Text = ime
+    End Sub
+
+    ''' <summary>
+    ''' The image of scheme shema in the image list of the regulator's type, Nothing where the list has
+    ''' none; ime gets the scheme's name, its image's key ("shema401ar.bmp" is 401ar, "64_shema201.bmp"
+    ''' is 201), else its number.
+    ''' </summary>
+    Private Function slika_sheme(ByVal shema As Integer, ByRef ime As String) As Image
         Dim sheme As ImageList = ImgListShemeSGC
-        Dim indeks As Integer = modbus_registri(MODREG_SHEMA)
+        Dim indeks As Integer = shema
         If tip_regulatorja = REG_WDC Then
             sheme = ImgListSheme
         ElseIf tip_regulatorja = REG_KSF_D Or tip_regulatorja = REG_KSF_DP Then
@@ -392,14 +423,11 @@ Partial Public Class Form1
             ' The SGC list starts at scheme 64.
             indeks -= 64
         End If
-        If indeks < 0 Or indeks >= sheme.Images.Count Then
-            lb_shema.Text = modbus_registri(MODREG_SHEMA)
-            lb_picshema.Image = Nothing
-            Exit Sub
-        End If
+        ime = shema.ToString()
+        If indeks < 0 Or indeks >= sheme.Images.Count Then Return Nothing
         Dim kljuc As String = sheme.Images.Keys(indeks)
-        lb_shema.Text = kljuc.Substring(kljuc.IndexOf("shema") + 5).Replace(".bmp", "")
-        lb_picshema.Image = sheme.Images(indeks)
-    End Sub
+        ime = kljuc.Substring(kljuc.IndexOf("shema") + 5).Replace(".bmp", "")
+        Return sheme.Images(indeks)
+    End Function
 
 End Class

@@ -284,8 +284,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Loads the parameter descriptions for the language in jezik from opisi/opisi_*.txt beside the
-    ''' program, line n describing parameter n, and shows the selected parameter's one again.
+    ''' Loads the parameter names and descriptions for the language in jezik from opisi/opisi_*.txt
+    ''' beside the program, line n for parameter n, and shows them again in the grid.
     ''' </summary>
     Private Sub odpri_datoteko_opisov()
         Dim ime As String
@@ -303,6 +303,7 @@ Partial Public Class Form1
             ime = "opisi_eng.txt"
         End If
         opis_parametra = IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "opisi", ime))
-        If izbrani_par < opis_parametra.Length AndAlso DGView1.Rows.Count > 0 Then lbopis.Text = opis_parametra(izbrani_par)
+        poimenuj_parametre()
+        If DGView1.Rows.Count > 0 Then lbopis.Text = opis(izbrani_par, 1)
     End Sub
 End Class

@@ -55,19 +55,36 @@ Module Okno
     End Sub
 
     ''' <summary>
-    ''' Runs akcija once on the open form of type T when pogoj holds for it; a timer looks, so it runs
-    ''' inside a modal dialog's loop too.
+    ''' Runs akcija once, when pogoj holds; a timer looks, so it runs inside a modal dialog's loop too.
     ''' </summary>
-    Sub NaDialogu(Of T As Form)(ByVal pogoj As Func(Of T, Boolean), ByVal akcija As Action(Of T))
+    Sub Ko(ByVal pogoj As Func(Of Boolean), ByVal akcija As Action)
         Dim ura As New Timer With {.Interval = 100}
         AddHandler ura.Tick,
             Sub()
-                Dim okno = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                If okno Is Nothing OrElse Not pogoj(okno) Then Exit Sub
+                If Not pogoj() Then Exit Sub
                 ura.Stop()
-                akcija(okno)
+                akcija()
             End Sub
         ura.Start()
+    End Sub
+
+    ''' <summary>Runs akcija once on the open form of type T when pogoj holds for it.</summary>
+    Sub NaDialogu(Of T As Form)(ByVal pogoj As Func(Of T, Boolean), ByVal akcija As Action(Of T))
+        Dim okno = Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(pogoj)
+        Ko(Function() okno() IsNot Nothing, Sub() akcija(okno()))
+    End Sub
+
+    ''' <summary>
+    ''' Answers a file dialog, once it shows, with the file pot, as a user who types it and clicks Open
+    ''' or Save (the name box and button of Mono's dialog).
+    ''' </summary>
+    Sub VDatoteko(ByVal dialog As FileDialog, ByVal pot As String)
+        Dim polje = Function(ime As String) CType(GetType(FileDialog).GetField(ime, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog), Control)
+        Ko(Function() polje("openSaveButton").Visible,
+            Sub()
+                polje("fileNameComboBox").Text = pot
+                CType(polje("openSaveButton"), Button).PerformClick()
+            End Sub)
     End Sub
 
     ''' <summary>A mouse button pressed on a control, as a click by the user raises it.</summary>
