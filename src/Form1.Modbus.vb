@@ -91,13 +91,14 @@ Partial Public Class Form1
         modbus_dolzina_online = 30
         Timer_modbus.Enabled = True
         If s_konfiguracijo Then
+            online = 0
             port_status = 1
             korak_config = 1
             pbar_zagon.Value = 0
             zahteve = BERI_TIP
         Else
             port_status = 2
-            go_online = 1
+            online = 1
             omogoci_panele(True)
             Tab1.SelectedTab = TabPage5
         End If
@@ -112,6 +113,8 @@ Partial Public Class Form1
         zahteve = 0
         zahteva_online = 0
         krog_vpisan = 0
+        izklop_sim = 0
+        zahteva_sim = 0
         If _Connection IsNot Nothing Then _Connection.Close()
         _Connection = Nothing
         If SerialPort1.IsOpen Then
@@ -174,6 +177,19 @@ Partial Public Class Form1
                 start = MODREG_PARAMETRI
                 dolzina = DGView1.Rows.Count
                 funkcija = 16
+            Case VPIS_ROCNO
+                start = MODREG_IZHODI_ROCNO
+                dolzina = 2
+                funkcija = 16
+            Case IZKLOP_TIPALA
+                start = MODREG_SIM
+                dolzina = 1
+                funkcija = 6
+            Case VPIS_TIPALA
+                ' The simulated value of sensor zahteva_sim.
+                start = register_tipala(Math.Abs(zahteva_sim) - 1)
+                dolzina = 1
+                funkcija = 6
             Case VPIS_KROGA
                 ' The temporary mode of circuit krog_vpisan.
                 start = If(Math.Abs(krog_vpisan) = 2, MODREG_K2_DODATNA, MODREG_K1_DODATNA)
@@ -208,19 +224,20 @@ Partial Public Class Form1
                 Exit Sub
             End If
             lb_piccom.ImageIndex = If(lb_piccom.ImageIndex = 18, 19, 18)
-            If korak_oddaje = 1 Then podkorak_oddaje += 1 Else zahteva_online = 0
-            korak_oddaje = 0
+            If korak_oddaje = 1 Then
+                podkorak_oddaje += 1
+                korak_oddaje = 0
+            Else
+                zahteva_online = 0
+                korak_oddaje = 0
+                pokazi_online()
+            End If
         End If
 
         stevec_ponovitev = 0
         If tip_oddaje = 0 Then
             podkorak_oddaje = 0
-            If krog_vpisan > 0 Then
-                ' 101 to 104 are no bits of zahteve: krog_vpisan asks for VPIS_KROGA and turns
-                ' negative while it is served.
-                tip_oddaje = VPIS_KROGA
-                krog_vpisan = -krog_vpisan
-            Else
+            If Not (vzemi(krog_vpisan, VPIS_KROGA) OrElse vzemi(izklop_sim, IZKLOP_TIPALA) OrElse vzemi(zahteva_sim, VPIS_TIPALA)) Then
                 tip_oddaje = zahteve And -zahteve
                 zahteve = zahteve And Not tip_oddaje
             End If
@@ -247,6 +264,18 @@ Partial Public Class Form1
         modbus_dolzina = Math.Min(MODBUS_BLOK, dolzina - podkorak_oddaje * MODBUS_BLOK)
         mod_send = poslji_okvir(modbus_naslov, modbus_funkcija, modbus_start, modbus_dolzina, 1)
     End Sub
+
+    ''' <summary>
+    ''' Starts request tip, one of 101 to 104, which are no bits of zahteve, where the field that asks
+    ''' for it (krog_vpisan, izklop_sim, zahteva_sim) is positive; the field turns negative while it is
+    ''' served, so that one asked again meanwhile stays asked.
+    ''' </summary>
+    Private Function vzemi(ByRef zahteva As Integer, ByVal tip As Integer) As Boolean
+        If zahteva <= 0 Then Return False
+        zahteva = -zahteva
+        tip_oddaje = tip
+        Return True
+    End Function
 
     ''' <summary>
     ''' Asks the engine for the online poll: the live block from MODREG_WARN_ERR.
@@ -350,7 +379,9 @@ Partial Public Class Form1
                 For i = 0 To dolzina - 1
                     Dim v = Convert.ToInt32(telo.Substring(6 + i * 4, 4), 16)
                     If v > 32767 Then v -= 65536
-                    modbus_registri(start + i) = v
+                    ' The online poll's values go to read_modbus_registri only: a change waiting
+                    ' in modbus_registri to be written stays.
+                    If korak_oddaje = 1 Then modbus_registri(start + i) = v
                     read_modbus_registri(start + i) = v
                 Next
             End If
@@ -389,6 +420,10 @@ Partial Public Class Form1
                 ' Asked again while it was served, it stays asked.
                 If krog_vpisan < 0 Then krog_vpisan = 0
                 zahteve = zahteve Or BERI_STATUS
+            Case IZKLOP_TIPALA
+                If izklop_sim < 0 Then izklop_sim = 0
+            Case VPIS_TIPALA
+                If zahteva_sim < 0 Then zahteva_sim = 0
             Case BERI_PROGRAME
                 uredi_program()
             Case BERI_PARAMETRE

@@ -239,6 +239,7 @@ Partial Public Class Form1
         ComboPorts.Text = savedport
         modbus_naslov = 1
         Timer_scan_port.Enabled = Not My.Settings.saved_tcpip
+        Chart1.ChartAreas(0).CursorX.IsUserSelectionEnabled = True
         menjaj_jezik()
         form_load = False
     End Sub

@@ -1,7 +1,8 @@
 ' Stand-in for the Windows Forms chart control (System.Windows.Forms.DataVisualization), written
 ' because Mono's copy of that assembly throws in Chart.BeginInit. It holds only the types and
 ' members that ZALVATIA calls: it keeps the series and points the program adds and draws each
-' enabled series as a line, scaled to its data. Not the real chart library.
+' enabled series as a line, scaled to its data (or to the X range zoomed to, by dragging the mouse
+' where the cursor allows it), and redraws twice a second. Not the real chart library.
 Imports System.ComponentModel
 Imports System.Windows.Forms
 
@@ -82,6 +83,34 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property LabelStyle As New LabelStyle
         Public Property Maximum As Double = Double.NaN
         Public Property Minimum As Double = Double.NaN
+        Public ReadOnly Property ScaleView As New AxisScaleView
+    End Class
+
+    ''' <summary>The part of an axis shown: all of it until zoomed.</summary>
+    Public Class AxisScaleView
+        Public Property ViewMinimum As Double = Double.NaN
+        Public Property ViewMaximum As Double = Double.NaN
+
+        Public ReadOnly Property IsZoomed As Boolean
+            Get
+                Return Not Double.IsNaN(ViewMinimum)
+            End Get
+        End Property
+
+        Public Sub Zoom(ByVal viewStart As Double, ByVal viewEnd As Double)
+            ViewMinimum = Math.Min(viewStart, viewEnd)
+            ViewMaximum = Math.Max(viewStart, viewEnd)
+        End Sub
+
+        ''' <summary>Shows the whole axis again (one level of zoom is all the stand-in keeps).</summary>
+        Public Sub ZoomReset(ByVal numberOfViews As Integer)
+            ViewMinimum = Double.NaN
+            ViewMaximum = Double.NaN
+        End Sub
+    End Class
+
+    Public Class Cursor
+        Public Property IsUserSelectionEnabled As Boolean
     End Class
 
     Public Class ChartArea
@@ -90,6 +119,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property AxisX As New Axis
         Public Property AxisY As New Axis
         Public Property AxisY2 As New Axis
+        Public ReadOnly Property CursorX As New Cursor
     End Class
 
     Public Class Legend
@@ -176,9 +206,36 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Legends As New List(Of Legend)
         Public ReadOnly Property Series As New SeriesCollection
 
+        Private ReadOnly osvezitev As New Timer With {.Interval = 500}
+        ''' <summary>The X range last drawn and where a mouse drag began, in pixels.</summary>
+        Private narisan_x As Double() = {0, 1}
+        Private zacetek_izbire As Integer = -1
+
         Public Sub New()
             DoubleBuffered = True
             ResizeRedraw = True
+            AddHandler osvezitev.Tick, Sub() Invalidate()
+            osvezitev.Start()
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then osvezitev.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+
+        Private Function x_pri(ByVal piksel As Integer) As Double
+            Return narisan_x(0) + (piksel - 10) / Math.Max(Width - 20, 1) * (narisan_x(1) - narisan_x(0))
+        End Function
+
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            If ChartAreas.Count > 0 AndAlso ChartAreas(0).CursorX.IsUserSelectionEnabled Then zacetek_izbire = e.X
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
+            If zacetek_izbire >= 0 AndAlso Math.Abs(e.X - zacetek_izbire) > 3 Then ChartAreas(0).AxisX.ScaleView.Zoom(x_pri(zacetek_izbire), x_pri(e.X))
+            zacetek_izbire = -1
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -214,15 +271,22 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                         ymin = Math.Min(ymin, p.YValues(0)) : ymax = Math.Max(ymax, p.YValues(0))
                     Next
                 Next
+                Dim pogled = If(ChartAreas.Count > 0, ChartAreas(0).AxisX.ScaleView, New AxisScaleView)
+                If pogled.IsZoomed Then
+                    xmin = pogled.ViewMinimum
+                    xmax = pogled.ViewMaximum
+                End If
                 If xmax = xmin Then xmax = xmin + 1
+                narisan_x = {xmin, xmax}
                 If ymax = ymin Then ymax = ymin + 1
                 For Each s In vidne
                     Dim barva = If(s.Color.IsEmpty, Barve(Series.IndexOf(s) Mod Barve.Length), s.Color)
-                    Dim tocke = s.Points.ConvertAll(Function(p) New PointF(
+                    Dim tocke = s.Points.FindAll(Function(p) p.XValue >= xmin AndAlso p.XValue <= xmax).ConvertAll(Function(p) New PointF(
                         CSng(area.Left + (p.XValue - xmin) / (xmax - xmin) * area.Width),
                         CSng(area.Bottom - (p.YValues(0) - ymin) / (ymax - ymin) * area.Height)))
                     Using pero As New Pen(barva, Math.Max(1, s.BorderWidth))
-                        If tocke.Count = 1 Then
+                        If tocke.Count = 0 Then
+                        ElseIf tocke.Count = 1 Then
                             g.DrawEllipse(pero, tocke(0).X - 1, tocke(0).Y - 1, 2, 2)
                         Else
                             g.DrawLines(pero, tocke.ToArray())

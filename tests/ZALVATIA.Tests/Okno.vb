@@ -74,6 +74,17 @@ Module Okno
         Ko(Function() okno() IsNot Nothing, Sub() akcija(okno()))
     End Sub
 
+    ''' <summary>Closes the next message box when it shows; the function tells whether it has.</summary>
+    Function ZapriSporocilo() As Func(Of Boolean)
+        Dim prikazano = False
+        NaDialogu(Of Form)(Function(d) d.GetType().Name = "MessageBoxForm",
+            Sub(d)
+                prikazano = True
+                d.Close()
+            End Sub)
+        Return Function() prikazano
+    End Function
+
     ''' <summary>
     ''' Answers a file dialog, once it shows, with the file pot, as a user who types it and clicks Open
     ''' or Save (the name box and button of Mono's dialog).
@@ -87,9 +98,18 @@ Module Okno
             End Sub)
     End Sub
 
+    Private Sub Sprozi(ByVal kontrola As Control, ByVal dogodek As String, ByVal podatki As EventArgs)
+        GetType(Control).GetMethod(dogodek, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kontrola, {podatki})
+    End Sub
+
     ''' <summary>A mouse button pressed on a control, as a click by the user raises it.</summary>
     Sub Pritisni(ByVal kontrola As Control, ByVal gumb As MouseButtons)
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kontrola, {New MouseEventArgs(gumb, 1, 1, 1, 0)})
+        Sprozi(kontrola, "OnMouseDown", New MouseEventArgs(gumb, 1, 1, 1, 0))
+    End Sub
+
+    ''' <summary>A click on a control that has no PerformClick (a label).</summary>
+    Sub Klikni(ByVal kontrola As Control)
+        Sprozi(kontrola, "OnClick", EventArgs.Empty)
     End Sub
 
 End Module

@@ -106,15 +106,10 @@ Public Class ParametriTest
         If vsebina = "" Then IO.File.WriteAllText(datoteka, "")
         Dim f = Odpri()
         Try
-            Dim sporocilo = False
-            NaDialogu(Of Form)(Function(d) d.GetType().Name = "MessageBoxForm",
-                Sub(d)
-                    sporocilo = True
-                    d.Close()
-                End Sub)
+            Dim sporocilo = ZapriSporocilo()
             VDatoteko(f.OpenFiledlg, datoteka)
             f.mnfileopen.PerformClick()
-            Assert.True(sporocilo)
+            Assert.True(sporocilo())
             Assert.Equal(0, f.DGView1.Rows.Count)
         Finally
             f.Close()
