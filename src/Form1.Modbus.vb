@@ -88,7 +88,7 @@ Partial Public Class Form1
         modbus_naslov_online = modbus_naslov
         modbus_funkcija_online = 3
         modbus_start_online = MODREG_WARN_ERR
-        modbus_dolzina_online = 30
+        modbus_dolzina_online = MODREG_CAS + 4 - MODREG_WARN_ERR
         Timer_modbus.Enabled = True
         If s_konfiguracijo Then
             online = 0
@@ -130,6 +130,7 @@ Partial Public Class Form1
         pn_warnerr.Enabled = povezan
         pn_statistika.Enabled = povezan
         pn_editpar.Enabled = povezan
+        gbcas.Visible = povezan
         pn_zagon.Visible = Not povezan
         lb_piccom.ImageIndex = If(povezan, 18, 17)
         Timer_online.Enabled = povezan
@@ -176,6 +177,19 @@ Partial Public Class Form1
             Case VPIS_PARAMETROV
                 start = MODREG_PARAMETRI
                 dolzina = DGView1.Rows.Count
+                funkcija = 16
+            Case BERI_STATISTIKO
+                start = MODREG_STATISTIKA
+                dolzina = 8 * STAT_UR
+            Case BERI_OBRATCASE
+                start = MODREG_OBRATCASI
+                dolzina = 20
+            Case BERI_NAPAKE, BERI_OPOZORILA
+                start = If(zahteva = BERI_NAPAKE, MODREG_NAPAKE, MODREG_OPOZORILA)
+                dolzina = 97
+            Case VPISI_URO
+                start = MODREG_CAS
+                dolzina = 4
                 funkcija = 16
             Case VPIS_ROCNO
                 start = MODREG_IZHODI_ROCNO
@@ -248,10 +262,11 @@ Partial Public Class Form1
         End If
         Dim funkcija, start, dolzina As Integer
         obseg_zahteve(tip_oddaje, funkcija, start, dolzina)
-        If tip_oddaje = BERI_PARAMETRE Then
-            pbbranjepar.Maximum = dolzina
-            pbbranjepar.Value = Math.Min(podkorak_oddaje * MODBUS_BLOK, dolzina)
-            pbbranjepar.Visible = pbbranjepar.Value < dolzina
+        Dim napredek = If(tip_oddaje = BERI_PARAMETRE, pbbranjepar, If(tip_oddaje = BERI_STATISTIKO, pb_statistika, Nothing))
+        If napredek IsNot Nothing Then
+            napredek.Maximum = dolzina
+            napredek.Value = Math.Min(podkorak_oddaje * MODBUS_BLOK, dolzina)
+            napredek.Visible = napredek.Value < dolzina
         End If
         If podkorak_oddaje * MODBUS_BLOK >= dolzina Then
             Dim koncana = tip_oddaje
@@ -282,6 +297,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timer_online_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_online.Tick
         zahteva_online = 1
+        pokazi_serije()
         If DGView1.CurrentRow IsNot Nothing AndAlso DGView1.CurrentRow.Index <> izbrani_par Then izberi_parameter(DGView1.CurrentRow.Index)
     End Sub
 
@@ -420,6 +436,16 @@ Partial Public Class Form1
                 ' Asked again while it was served, it stays asked.
                 If krog_vpisan < 0 Then krog_vpisan = 0
                 zahteve = zahteve Or BERI_STATUS
+            Case BERI_STATISTIKO
+                narisi_statistiko()
+            Case BERI_OBRATCASE
+                pokazi_obratovalne_case()
+            Case BERI_NAPAKE
+                pokazi_dnevnik(0)
+            Case BERI_OPOZORILA
+                pokazi_dnevnik(1)
+            Case VPISI_URO
+                m_beri_uro = True
             Case IZKLOP_TIPALA
                 If izklop_sim < 0 Then izklop_sim = 0
             Case VPIS_TIPALA

@@ -5,12 +5,11 @@
 Partial Public Class Form1
 
     ''' <summary>
-    ''' Live registers besides globalni's: room sensors Tr1 and Tr2, the regulator's time (hour x 256
-    ''' + minute), the energy of the last 24 hours, solar power and flow.
+    ''' Live registers besides globalni's: room sensors Tr1 and Tr2, the energy of the last 24 hours,
+    ''' solar power and flow.
     ''' </summary>
     Private Const MODREG_TR1 As Integer = 30
     Private Const MODREG_TR2 As Integer = 32
-    Private Const MODREG_URA As Integer = 36
     Private Const MODREG_ENERGIJA24H As Integer = 47
     Private Const MODREG_MOC_SONCE As Integer = 48
     Private Const MODREG_PRETOK As Integer = 53
@@ -52,13 +51,14 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Shows the live block just polled: the warning and notification icons and the regulator's time
-    ''' always, and while online the temperatures, outputs and energy, with a chart point and a log line.
+    ''' (lb_time too when asked for) and while online the temperatures, outputs and energy, with a chart point and a log line.
     ''' </summary>
     Private Sub pokazi_online()
         Dim r = read_modbus_registri
         lb_picnapaka.ImageIndex = If((r(MODREG_WARN_ERR) And 1) <> 0, 13, 14)
         lb_picopozorilo.ImageIndex = If((r(MODREG_WARN_ERR) And 2) <> 0, 15, 16)
-        lb_time1.Text = Format(r(MODREG_URA) \ 256, "00") & ":" & Format(r(MODREG_URA) And 255, "00")
+        lb_time1.Text = Format(r(MODREG_CAS + 2) \ 256, "00") & ":" & Format(r(MODREG_CAS + 2) And 255, "00")
+        pokazi_uro()
         ' The regulator's simulation switches and manual outputs, where no change of them waits to be
         ' written.
         If izklop_sim = 0 Then modbus_registri(MODREG_SIM) = r(MODREG_SIM)
@@ -111,13 +111,11 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Adds the live values as a point to every series of Chart1; a series shows while its chk_* box
-    ''' is ticked.
+    ''' Adds the live values as a point to every series of Chart1.
     ''' </summary>
     Private Sub dodaj_tocko()
         chart1_num_points += 1
         For Each serija In Chart1.Series
-            serija.Enabled = CType(Controls.Find("chk_" & serija.Name.ToLower(), True)(0), CheckBox).Checked
             Dim y = vrednost_serije(serija.Name)
             If Not Double.IsNaN(y) Then serija.Points.AddXY(chart1_num_points, y)
         Next

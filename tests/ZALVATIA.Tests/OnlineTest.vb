@@ -7,7 +7,7 @@ Public Class OnlineTest
     ''' Warning and notification flags, Tr1 21.5, PWM of R2 40% (R3 none), R2 manual, R1 on, time
     ''' 14:05, T1 20.1, T2 no sensor, T4z 22.5.
     ''' </summary>
-    Private ReadOnly zacetni As String() = {"3 0", "29 3", "30 215", "31 10495", "33 4", "34 4", "35 2", "36 3589", "38 201", "39 -32768", "49 225", "50 -32768"}
+    Private ReadOnly zacetni As String() = {"3 0", "29 3", "30 215", "31 10495", "33 4", "34 4", "35 2", "62 3589", "38 201", "39 -32768", "49 225", "50 -32768"}
 
     ''' <summary>Form1 connected with x (no configuration), so online from the start.</summary>
     Private Sub Online(ByVal preizkus As Action(Of Form1))
