@@ -57,6 +57,23 @@ Public Class PovezavaTest
     End Sub
 
     ''' <summary>
+    ''' In serial mode the scan goes on without waiting or throwing, also on a port with nothing
+    ''' behind it.
+    ''' </summary>
+    <Fact>
+    Sub SerijskiPregledTece()
+        ZALVATIA.My.MySettings.Default.saved_tcpip = False
+        Dim f = Odpri()
+        Try
+            Cakaj(Function() False, 6000)
+            Assert.Equal(IO.Ports.SerialPort.GetPortNames().Length, f.ComboPorts.Items.Count)
+            Assert.True(f.pn_zagon.Visible)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A peer that records the program's frames and answers the n-th one by odgovor(n, frame), or
     ''' not at all where that gives Nothing.
     ''' </summary>
