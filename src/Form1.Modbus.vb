@@ -238,12 +238,12 @@ Partial Public Class Form1
                 Exit Sub
             End If
             lb_piccom.ImageIndex = If(lb_piccom.ImageIndex = 18, 19, 18)
-            If korak_oddaje = 1 Then
+            Dim odgovor_na = korak_oddaje
+            korak_oddaje = 0
+            If odgovor_na = 1 Then
                 podkorak_oddaje += 1
-                korak_oddaje = 0
             Else
                 zahteva_online = 0
-                korak_oddaje = 0
                 pokazi_online()
             End If
         End If

@@ -67,10 +67,11 @@ Partial Public Class Form1
             modbus_registri(MODREG_IZHODI_REZIM) = r(MODREG_IZHODI_REZIM)
         End If
         If online = 0 Then Exit Sub
+        Dim oznake = tipala(), vnosi = vnosi_tipal(), lucke = izhodi()
         For i = 0 To 9
-            tipala()(i).Text = imena_tipal(i) & "= " & temperatura(r(register_tipala(i)))
-            If izklop_sim = 0 Then vnosi_tipal()(i).Visible = ((r(MODREG_SIM) >> i) And 1) = 1
-            izhodi()(i).BackColor = If(((r(MODREG_IZHODI) >> i) And 1) = 1, Color.LimeGreen, Color.Gray)
+            oznake(i).Text = imena_tipal(i) & "= " & temperatura(r(register_tipala(i)))
+            If izklop_sim = 0 Then vnosi(i).Visible = ((r(MODREG_SIM) >> i) And 1) = 1
+            lucke(i).BackColor = If(((r(MODREG_IZHODI) >> i) And 1) = 1, Color.LimeGreen, Color.Gray)
             Controls.Find("pic_r" & i & "_rocno", True)(0).Visible = ((r(MODREG_IZHODI_ROCNO) >> i) And 1) = 1
         Next
         For i = 0 To imena_izracunanih.Length - 1
