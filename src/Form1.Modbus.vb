@@ -130,6 +130,8 @@ Partial Public Class Form1
         pn_warnerr.Enabled = povezan
         pn_statistika.Enabled = povezan
         pn_editpar.Enabled = povezan
+        pn_temperature.Enabled = povezan
+        pn_izhodi.Enabled = povezan
         gbcas.Visible = povezan
         pn_zagon.Visible = Not povezan
         lb_piccom.ImageIndex = If(povezan, 18, 17)

@@ -98,7 +98,10 @@ Module Okno
             End Sub)
     End Sub
 
+    ''' <summary>Raises the event as a user's click would: only on a control that is Enabled and Visible.</summary>
     Private Sub Sprozi(ByVal kontrola As Control, ByVal dogodek As String, ByVal podatki As EventArgs)
+        Assert.True(kontrola.Enabled, kontrola.Name & " is disabled")
+        Assert.True(kontrola.Visible, kontrola.Name & " is hidden")
         GetType(Control).GetMethod(dogodek, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kontrola, {podatki})
     End Sub
 
