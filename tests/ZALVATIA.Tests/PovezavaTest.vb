@@ -9,19 +9,15 @@ Public Class PovezavaTest
     <InlineData(2561, 10, "402r", True)>
     <InlineData(256, 64, "201", True)>
     Sub PovezavaPokazeTipShemoInSkupine(ByVal tip As Integer, ByVal shema As Integer, ByVal ime As String, ByVal sgc As Boolean)
-        Dim f = PoveziTcp(ZazeniRegulator("3 " & tip, "4 105", "5 " & shema))
-        Try
-            Assert.True(Cakaj(Function() Not f.pn_zagon.Visible))
-            Assert.Equal((tip \ 256) & "." & (tip Mod 256) & "   v1.05", f.lb_tipverzija.Text)
-            Assert.Equal(ime, f.lb_shema.Text)
-            Assert.Equal(Not sgc, f.gr_krog1.Visible)
-            Assert.Equal(Not sgc, f.gr_svoda.Visible)
-            Assert.Equal(sgc, f.gr_sgc1.Visible)
-            Assert.True(f.pn_berivpisi.Enabled And f.pn_editpar.Enabled And f.pn_statistika.Enabled)
-        Finally
-            f.Close()
-            Regulator.Regulator.Ustavi()
-        End Try
+        Povezan({"3 " & tip, "4 105", "5 " & shema},
+            Sub(f)
+                Assert.Equal((tip \ 256) & "." & (tip Mod 256) & "   v1.05", f.lb_tipverzija.Text)
+                Assert.Equal(ime, f.lb_shema.Text)
+                Assert.Equal(Not sgc, f.gr_krog1.Visible)
+                Assert.Equal(Not sgc, f.gr_svoda.Visible)
+                Assert.Equal(sgc, f.gr_sgc1.Visible)
+                Assert.True(f.pn_berivpisi.Enabled And f.pn_editpar.Enabled And f.pn_statistika.Enabled)
+            End Sub)
     End Sub
 
     <Fact>
