@@ -167,12 +167,12 @@ Public Class Dod_funkcija
             End If
 
         End If
-        ' Holiday dates are limited to the range from tomorrow up to one year ahead. This range is
-        ' set before any SetDate call below.
+        ' Holiday dates are limited to the range from the start of tomorrow up to one year ahead.
+        ' This range is set before any SetDate call below.
         ' Mono's MonthCalendar refuses a MinDate above its selection (.NET moves the selection), so
         ' the selection first moves past it.
         cal_pocitnice.SetDate(DateAdd(DateInterval.Day, 2, Now()))
-        cal_pocitnice.MinDate = DateAdd(DateInterval.Day, 1, Now())
+        cal_pocitnice.MinDate = DateAdd(DateInterval.Day, 1, Today)
         cal_pocitnice.MaxDate = DateAdd(DateInterval.Year, 1, Now())
         Dim datum As DateTime = Now()
 
@@ -198,8 +198,9 @@ Public Class Dod_funkcija
                         cal_pocitnice.Visible = False
                     Else
                         ' The year is not stored, so the month/day value is placed in the current
-                        ' year.
+                        ' year, or in the next one once that day has passed.
                         datum_pocitnic = New DateTime(datum.Year, modbus_registri(10) \ 256, modbus_registri(10) Mod 256, 0, 0, 0)
+                        If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
                         datumx = datum_pocitnic
                         If IsDate(datumx) Then
                             cal_pocitnice.SetDate(datumx)
@@ -238,6 +239,7 @@ Public Class Dod_funkcija
                 lb_st1.Visible = False
                 If (modbus_registri(9) = 2) Then
                     datum_pocitnic = New DateTime(datum.Year, modbus_registri(10) \ 256, modbus_registri(10) Mod 256, 0, 0, 0)
+                    If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
                     datumx = datum_pocitnic
                     If IsDate(datumx) Then
                         cal_pocitnice.SetDate(datumx)
@@ -270,6 +272,7 @@ Public Class Dod_funkcija
                     cal_pocitnice.Visible = False
                 Else
                     datum_pocitnic = New DateTime(datum.Year, modbus_registri(16) \ 256, modbus_registri(16) Mod 256, 0, 0, 0)
+                    If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
                     datumx = datum_pocitnic
                     If IsDate(datumx) Then
                         cal_pocitnice.SetDate(datumx)

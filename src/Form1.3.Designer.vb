@@ -868,7 +868,7 @@ Partial Class Form1
         '
         Me.num_tr2.DecimalPlaces = 1
         Me.num_tr2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_tr2.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_tr2.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_tr2.Location = New System.Drawing.Point(191, VPIS_TIPALA)
         Me.num_tr2.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.num_tr2.Name = "num_tr2"
@@ -881,7 +881,7 @@ Partial Class Form1
         '
         Me.num_tr1.DecimalPlaces = 1
         Me.num_tr1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_tr1.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_tr1.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_tr1.Location = New System.Drawing.Point(191, 77)
         Me.num_tr1.Maximum = New Decimal(New Integer() {50, 0, 0, 0})
         Me.num_tr1.Name = "num_tr1"
@@ -916,7 +916,7 @@ Partial Class Form1
         '
         Me.num_t8.DecimalPlaces = 1
         Me.num_t8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_t8.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_t8.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_t8.Location = New System.Drawing.Point(191, 52)
         Me.num_t8.Maximum = New Decimal(New Integer() {160, 0, 0, 0})
         Me.num_t8.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})

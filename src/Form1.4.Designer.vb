@@ -7,7 +7,7 @@ Partial Class Form1
         '
         'num_t7
         '
-        Me.num_t7.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_t7.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_t7.Location = New System.Drawing.Point(191, 27)
         Me.num_t7.Maximum = New Decimal(New Integer() {160, 0, 0, 0})
         Me.num_t7.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})
@@ -21,7 +21,7 @@ Partial Class Form1
         '
         Me.num_t6.DecimalPlaces = 1
         Me.num_t6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_t6.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_t6.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_t6.Location = New System.Drawing.Point(191, 2)
         Me.num_t6.Maximum = New Decimal(New Integer() {160, 0, 0, 0})
         Me.num_t6.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})
@@ -35,7 +35,7 @@ Partial Class Form1
         '
         Me.num_t5.DecimalPlaces = 1
         Me.num_t5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_t5.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_t5.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_t5.Location = New System.Drawing.Point(34, VPIS_TIPALA)
         Me.num_t5.Maximum = New Decimal(New Integer() {160, 0, 0, 0})
         Me.num_t5.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})
@@ -49,7 +49,7 @@ Partial Class Form1
         '
         Me.num_t4.DecimalPlaces = 1
         Me.num_t4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_t4.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_t4.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_t4.Location = New System.Drawing.Point(34, 77)
         Me.num_t4.Maximum = New Decimal(New Integer() {160, 0, 0, 0})
         Me.num_t4.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})
@@ -63,7 +63,7 @@ Partial Class Form1
         '
         Me.num_t3.DecimalPlaces = 1
         Me.num_t3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_t3.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_t3.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_t3.Location = New System.Drawing.Point(34, 52)
         Me.num_t3.Maximum = New Decimal(New Integer() {160, 0, 0, 0})
         Me.num_t3.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})
@@ -77,7 +77,7 @@ Partial Class Form1
         '
         Me.num_t2.DecimalPlaces = 1
         Me.num_t2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_t2.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_t2.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_t2.Location = New System.Drawing.Point(34, 27)
         Me.num_t2.Maximum = New Decimal(New Integer() {160, 0, 0, 0})
         Me.num_t2.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})
@@ -102,7 +102,7 @@ Partial Class Form1
         '
         Me.num_t1.DecimalPlaces = 1
         Me.num_t1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.num_t1.Increment = New Decimal(New Integer() {1, 0, 0, VPIS_SERVIS})
+        Me.num_t1.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.num_t1.Location = New System.Drawing.Point(34, 2)
         Me.num_t1.Maximum = New Decimal(New Integer() {160, 0, 0, 0})
         Me.num_t1.Minimum = New Decimal(New Integer() {20, 0, 0, -2147483648})

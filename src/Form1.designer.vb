@@ -956,7 +956,7 @@ Partial Class Form1
         Me.num_sgc_t6.BackColor = System.Drawing.Color.Gainsboro
         Me.num_sgc_t6.DecimalPlaces = 1
         Me.num_sgc_t6.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
-        Me.num_sgc_t6.Increment = New Decimal(New Integer() {5, 0, 0, VPIS_SERVIS})
+        Me.num_sgc_t6.Increment = New Decimal(New Integer() {5, 0, 0, 65536})
         Me.num_sgc_t6.Location = New System.Drawing.Point(59, 166)
         Me.num_sgc_t6.Maximum = New Decimal(New Integer() {120, 0, 0, 0})
         Me.num_sgc_t6.Name = "num_sgc_t6"

@@ -29,9 +29,11 @@ Public Class Time_prog
     Const SIRINA_CAS_OS = 96 * KORAK_CAS_OS2 + 16
 
     ''' <summary>
-    ''' The last day, slot and button written by miska_event. All start at 0.
+    ''' The last day, slot and button written by miska_event. The slot starts at -1, so the first
+    ''' edit is never taken for a repeat.
     ''' </summary>
-    Private oldday, oldpoz, oldtipka As Integer
+    Private oldday, oldtipka As Integer
+    Private oldpoz As Integer = -1
     Private tinterval, oldinterval As String
     ''' <summary>
     ''' Slot column of the last handled MouseMove. Setting it to -1 forces the next move to be
@@ -543,7 +545,7 @@ Public Class Time_prog
 
         ' Skips drawing until the register load has run. Edits made before then are overwritten by
         ' izpisi_program.
-        If Timer_start.Enabled Then Exit Sub
+        If Timer_start.Enabled Then g09.Dispose() : bmp80.Dispose() : Exit Sub
         For x = 0 To 11
             For y = 0 To 7
                 a = (globalni.edit_prg(edit_prg_v_tednu, x) And 2 ^ y)
@@ -556,20 +558,28 @@ Public Class Time_prog
                 End If
             Next
         Next
+        g09.Dispose()
 
         If edit_prg_v_tednu = 0 Then
+            pn_pon.BackgroundImage?.Dispose()
             pn_pon.BackgroundImage = bmp80
         ElseIf edit_prg_v_tednu = 1 Then
+            pn_tor.BackgroundImage?.Dispose()
             pn_tor.BackgroundImage = bmp80
         ElseIf edit_prg_v_tednu = 2 Then
+            pn_sre.BackgroundImage?.Dispose()
             pn_sre.BackgroundImage = bmp80
         ElseIf edit_prg_v_tednu = 3 Then
+            pn_cet.BackgroundImage?.Dispose()
             pn_cet.BackgroundImage = bmp80
         ElseIf edit_prg_v_tednu = 4 Then
+            pn_pet.BackgroundImage?.Dispose()
             pn_pet.BackgroundImage = bmp80
         ElseIf edit_prg_v_tednu = 5 Then
+            pn_sob.BackgroundImage?.Dispose()
             pn_sob.BackgroundImage = bmp80
         Else
+            pn_ned.BackgroundImage?.Dispose()
             pn_ned.BackgroundImage = bmp80
         End If
     End Sub
@@ -606,6 +616,9 @@ Public Class Time_prog
         pn_pet_cas.Width = SIRINA_CAS_OS
         pn_sob_cas.Width = SIRINA_CAS_OS
         pn_ned_cas.Width = SIRINA_CAS_OS
+        g09.Dispose()
+        fn.Dispose()
+        shrani80.Dispose()
 
         ' All seven panels share this one bitmap instance.
         pn_pon_cas.BackgroundImage = bmp80

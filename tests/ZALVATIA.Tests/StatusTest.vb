@@ -102,4 +102,27 @@ Public Class StatusTest
             End Sub)
     End Sub
 
+    ''' <summary>A stored holiday end of tomorrow opens as it is; one whose day has passed this year, as next year's.</summary>
+    <Theory>
+    <InlineData(9, 1)>
+    <InlineData(9, -1)>
+    <InlineData(15, -1)>
+    Sub PocitniceSeOdprejoSShranjenimKoncem(ByVal register As Integer, ByVal dni As Integer)
+        Dim konec = Today.AddDays(dni)
+        Dim pokazano As Date
+        Povezan({"3 0", register & " 3", register + 1 & " " & konec.Month * 256 + konec.Day, register + 2 & " 100"},
+            Sub(f)
+                Dim gumb = If(register = 9, f.rb_k1_pocitnice, f.rb_k2_pocitnice)
+                Assert.True(Cakaj(Function() gumb.Checked))
+                NaDialogu(Of Dod_funkcija)(Function(d) d.Visible,
+                    Sub(d)
+                        pokazano = d.cal_pocitnice.SelectionStart
+                        d.Cancel_Button.PerformClick()
+                    End Sub)
+                gumb.PerformClick()
+                Assert.True(Cakaj(Function() pokazano <> Nothing))
+                Assert.Equal(If(konec < Today, konec.AddYears(1), konec), pokazano)
+            End Sub)
+    End Sub
+
 End Class
