@@ -19,21 +19,21 @@ Public Class Dod_funkcija
         If (dodatna_editiraj < 3) Then
             ' The mode register holds the mode plus one, so 0 means no mode is stored for this
             ' circuit.
-            modbus_registri(9) = dodatna_editiraj + 1
+            modbus_registri(MODREG_K1_DODATNA) = dodatna_editiraj + 1
             If (dodatna_editiraj < 2) Then
                 ' The end time is stored in quarter hours since midnight, rounded down. For
                 ' example, 17:40 gives 17*4 + 40\15 = 70.
-                modbus_registri(10) = dtp_caspartieco.Value.Hour * 4 + dtp_caspartieco.Value.Minute \ 15
+                modbus_registri(MODREG_K1_DOD_CAS) = dtp_caspartieco.Value.Hour * 4 + dtp_caspartieco.Value.Minute \ 15
 
 
             Else
                 ' The end date is stored as month*256 + day, without the year. For example, 24
                 ' December gives 12*256 + 24 = 3096.
-                modbus_registri(10) = cal_pocitnice.SelectionStart.Month * 256 + cal_pocitnice.SelectionStart.Day
+                modbus_registri(MODREG_K1_DOD_CAS) = cal_pocitnice.SelectionStart.Month * 256 + cal_pocitnice.SelectionStart.Day
             End If
             ' The temperature is stored in tenths of a degree. For example, 21.5 gives 215. The
             ' control allows 4 to 30 in 0.5 steps, so the register gets 40 to 300.
-            modbus_registri(11) = num_dodatna.Value * 10
+            modbus_registri(MODREG_K1_DOD_TEMP) = num_dodatna.Value * 10
 
         Else
 
@@ -42,15 +42,15 @@ Public Class Dod_funkcija
                 ' The same encoding as for the first circuit, shifted to registers 15 to 17.
                 krogx = dodatna_editiraj Mod 3
 
-                modbus_registri(15) = krogx + 1
+                modbus_registri(MODREG_K2_DODATNA) = krogx + 1
                 If (krogx < 2) Then
-                    modbus_registri(16) = dtp_caspartieco.Value.Hour * 4 + dtp_caspartieco.Value.Minute \ 15
+                    modbus_registri(MODREG_K2_DOD_CAS) = dtp_caspartieco.Value.Hour * 4 + dtp_caspartieco.Value.Minute \ 15
 
 
                 Else
-                    modbus_registri(16) = cal_pocitnice.SelectionStart.Month * 256 + cal_pocitnice.SelectionStart.Day
+                    modbus_registri(MODREG_K2_DOD_CAS) = cal_pocitnice.SelectionStart.Month * 256 + cal_pocitnice.SelectionStart.Day
                 End If
-                modbus_registri(17) = num_dodatna.Value * 10
+                modbus_registri(MODREG_K2_DOD_TEMP) = num_dodatna.Value * 10
 
             Else
 
@@ -81,20 +81,20 @@ Public Class Dod_funkcija
         lb_dodatna.ImageIndex = dodatna_editiraj Mod 3
         ' Any language code not listed falls back to the English tooltips.
         If dodatna_editiraj Mod 3 = 0 Then
-            If jezik = 6 Then
+            If jezik = JEZIK_SLO Then
                 ToolTip3.SetToolTip(dtp_caspartieco, "Čas izteka Party funkcije.")
                 ToolTip3.SetToolTip(num_dodatna, "Želena Party temperatura.")
-            ElseIf jezik = 1 Then
+            ElseIf jezik = JEZIK_DEU Then
                 ToolTip3.SetToolTip(dtp_caspartieco, "Ablaufzeit des Party-Betriebs.")
                 ToolTip3.SetToolTip(num_dodatna, "Party Soll-Temperatur.")
-            ElseIf jezik = 2 Then
+            ElseIf jezik = JEZIK_FRA Then
                 ToolTip3.SetToolTip(dtp_caspartieco, "Temps expiré mode Party.")
                 ToolTip3.SetToolTip(num_dodatna, "Température cible mode Party.")
 
-            ElseIf jezik = 3 Then
+            ElseIf jezik = JEZIK_NIZ Then
                 ToolTip3.SetToolTip(dtp_caspartieco, "Aflooptijd van de Partyfunctie.")
                 ToolTip3.SetToolTip(num_dodatna, "Gewenste Partytemperatuur.")
-            ElseIf jezik = 4 Then
+            ElseIf jezik = JEZIK_ITA Then
                 ToolTip3.SetToolTip(dtp_caspartieco, "Tempo scaduto modalità Party.")
                 ToolTip3.SetToolTip(num_dodatna, "Obiettivo temperatura modalità Party.")
             Else
@@ -106,22 +106,22 @@ Public Class Dod_funkcija
 
         Else
             If dodatna_editiraj Mod 3 = 1 Then
-                If jezik = 6 Then
+                If jezik = JEZIK_SLO Then
                     ToolTip3.SetToolTip(dtp_caspartieco, "Čas izteka Eco funkcije.")
                     ToolTip3.SetToolTip(num_dodatna, "Želena Eco temperatura.")
 
-                ElseIf jezik = 1 Then
+                ElseIf jezik = JEZIK_DEU Then
                     ToolTip3.SetToolTip(dtp_caspartieco, "Ablaufzeit des Eco-Betriebs.")
 
                     ToolTip3.SetToolTip(num_dodatna, "Eco Soll-Temperatur.")
-                ElseIf jezik = 2 Then
+                ElseIf jezik = JEZIK_FRA Then
                     ToolTip3.SetToolTip(dtp_caspartieco, "Temps expiré mode Éco.")
                     ToolTip3.SetToolTip(num_dodatna, "Température cible mode Éco.")
 
-                ElseIf jezik = 3 Then
+                ElseIf jezik = JEZIK_NIZ Then
                     ToolTip3.SetToolTip(dtp_caspartieco, "Aflooptijd van de Ecofunctie.")
                     ToolTip3.SetToolTip(num_dodatna, "Gewenste Ecotemperatuur.")
-                ElseIf jezik = 4 Then
+                ElseIf jezik = JEZIK_ITA Then
                     ToolTip3.SetToolTip(dtp_caspartieco, "Tempo scaduto modalità Eco.")
                     ToolTip3.SetToolTip(num_dodatna, "Obiettivo temperatura modalità Eco.")
                 Else
@@ -133,23 +133,23 @@ Public Class Dod_funkcija
 
             Else
                 If dodatna_editiraj Mod 3 = 2 Then
-                    If jezik = 6 Then
+                    If jezik = JEZIK_SLO Then
                         ToolTip3.SetToolTip(num_dodatna, "Želena Počitniška temperatura.")
                         ToolTip3.SetToolTip(cal_pocitnice, "Datum izteka funkcije Počitnice.")
 
-                    ElseIf jezik = 1 Then
+                    ElseIf jezik = JEZIK_DEU Then
 
                         ToolTip3.SetToolTip(num_dodatna, "Ferien Soll-Temperatur.")
 
                         ToolTip3.SetToolTip(cal_pocitnice, "Ablaufzeit des Ferien-Betriebs.")
-                    ElseIf jezik = 2 Then
+                    ElseIf jezik = JEZIK_FRA Then
                         ToolTip3.SetToolTip(num_dodatna, "Température cible mode Vacances.")
                         ToolTip3.SetToolTip(cal_pocitnice, "Temps expiré mode Vacances.")
 
-                    ElseIf jezik = 3 Then
+                    ElseIf jezik = JEZIK_NIZ Then
                         ToolTip3.SetToolTip(num_dodatna, "Gewenste Vakantietemperatuur.")
                         ToolTip3.SetToolTip(cal_pocitnice, "Aflooptijd van de Vakantiefunctie.")
-                    ElseIf jezik = 4 Then
+                    ElseIf jezik = JEZIK_ITA Then
                         ToolTip3.SetToolTip(num_dodatna, "Obiettivo temperatura modalità Vacanza.")
                         ToolTip3.SetToolTip(cal_pocitnice, "Tempo scaduto modalità vacanza.")
                     Else
@@ -182,11 +182,11 @@ Public Class Dod_funkcija
             If (tip_regulatorja = 0) Then
                 ' The stored values are loaded only when the circuit is already in this same mode.
                 ' Otherwise the defaults for the mode are shown.
-                If (modbus_registri(9) = dodatna_editiraj + 1) Then
+                If (modbus_registri(MODREG_K1_DODATNA) = dodatna_editiraj + 1) Then
                     If (dodatna_editiraj < 2) Then
                         ' Decodes quarter hours onto today's date. For example, 70 gives 70\4 = 17
                         ' and (70 Mod 4)*15 = 30, so 17:30.
-                        datum_pocitnic = New DateTime(datum.Year, datum.Month, datum.Day, modbus_registri(10) \ 4, (modbus_registri(10) Mod 4) * 15, 0)
+                        datum_pocitnic = New DateTime(datum.Year, datum.Month, datum.Day, modbus_registri(MODREG_K1_DOD_CAS) \ 4, (modbus_registri(MODREG_K1_DOD_CAS) Mod 4) * 15, 0)
                         datumx = datum_pocitnic
                         If IsDate(datumx) Then
                             dtp_caspartieco.Value = datumx
@@ -199,7 +199,7 @@ Public Class Dod_funkcija
                     Else
                         ' The year is not stored, so the month/day value is placed in the current
                         ' year, or in the next one once that day has passed.
-                        datum_pocitnic = New DateTime(datum.Year, modbus_registri(10) \ 256, modbus_registri(10) Mod 256, 0, 0, 0)
+                        datum_pocitnic = New DateTime(datum.Year, modbus_registri(MODREG_K1_DOD_CAS) \ 256, modbus_registri(MODREG_K1_DOD_CAS) Mod 256, 0, 0, 0)
                         If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
                         datumx = datum_pocitnic
                         If IsDate(datumx) Then
@@ -211,7 +211,7 @@ Public Class Dod_funkcija
                     End If
                     ' Setting Value outside 4 to 30 makes the control throw, so the register must
                     ' hold 40 to 300 here.
-                    num_dodatna.Value = modbus_registri(11) / 10
+                    num_dodatna.Value = modbus_registri(MODREG_K1_DOD_TEMP) / 10
                 Else
                     If (dodatna_editiraj < 2) Then
 
@@ -237,8 +237,8 @@ Public Class Dod_funkcija
                 num_dodatna.Visible = False
                 dtp_caspartieco.Visible = False
                 lb_st1.Visible = False
-                If (modbus_registri(9) = 2) Then
-                    datum_pocitnic = New DateTime(datum.Year, modbus_registri(10) \ 256, modbus_registri(10) Mod 256, 0, 0, 0)
+                If (modbus_registri(MODREG_K1_DODATNA) = 2) Then
+                    datum_pocitnic = New DateTime(datum.Year, modbus_registri(MODREG_K1_DOD_CAS) \ 256, modbus_registri(MODREG_K1_DOD_CAS) Mod 256, 0, 0, 0)
                     If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
                     datumx = datum_pocitnic
                     If IsDate(datumx) Then
@@ -260,9 +260,9 @@ Public Class Dod_funkcija
 
             ' Second circuit: the same decoding and defaults as the first, using registers 15 to
             ' 17.
-            If (modbus_registri(15) = krogx + 1) Then
+            If (modbus_registri(MODREG_K2_DODATNA) = krogx + 1) Then
                 If (krogx < 2) Then
-                    datum_pocitnic = New DateTime(datum.Year, datum.Month, datum.Day, modbus_registri(16) \ 4, (modbus_registri(16) Mod 4) * 15, 0)
+                    datum_pocitnic = New DateTime(datum.Year, datum.Month, datum.Day, modbus_registri(MODREG_K2_DOD_CAS) \ 4, (modbus_registri(MODREG_K2_DOD_CAS) Mod 4) * 15, 0)
                     datumx = datum_pocitnic
                     If IsDate(datumx) Then
                         dtp_caspartieco.Value = datumx
@@ -271,7 +271,7 @@ Public Class Dod_funkcija
                     End If
                     cal_pocitnice.Visible = False
                 Else
-                    datum_pocitnic = New DateTime(datum.Year, modbus_registri(16) \ 256, modbus_registri(16) Mod 256, 0, 0, 0)
+                    datum_pocitnic = New DateTime(datum.Year, modbus_registri(MODREG_K2_DOD_CAS) \ 256, modbus_registri(MODREG_K2_DOD_CAS) Mod 256, 0, 0, 0)
                     If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
                     datumx = datum_pocitnic
                     If IsDate(datumx) Then
@@ -281,7 +281,7 @@ Public Class Dod_funkcija
                     End If
                     dtp_caspartieco.Visible = False
                 End If
-                num_dodatna.Value = modbus_registri(17) / 10
+                num_dodatna.Value = modbus_registri(MODREG_K2_DOD_TEMP) / 10
             Else
                 If (krogx < 2) Then
 
