@@ -1,26 +1,14 @@
-Imports System.Threading
-Imports System.IO
-Imports System.IO.Ports
-Imports System.Management 'Reference -> Assemblies -> System.Management
-
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Rewrites every translated caption, tooltip and grid header on the form for the language held
-    ''' in jezik: 6 is Slovenian, 1 German, 2 French, 3 Dutch and 4 Italian. Any other value,
-    ''' including 0 or 5, falls through to the English branch. Nothing is reset between languages,
-    ''' so every branch must assign the same set of controls. A control left out of one branch keeps
-    ''' the text of whichever language was shown before. The method writes form controls directly,
-    ''' so it has to run on the thread that created the form.
+    ''' in jezik; a code other than the five tested falls through to the English branch. Each branch
+    ''' assigns the same set of controls, as one left out would keep the previous language's text.
     ''' </summary>
     Public Sub menjaj_jezik()
 
 
-        ' All six language menu items are cleared first, and each branch then checks only its own
-        ' item, so exactly one stays checked after every call. Without this block, the previously
-        ' chosen language would stay checked next to the new one.
         mnangleski.Checked = False
         mnnemski.Checked = False
         mnfrancoski.Checked = False
@@ -28,14 +16,8 @@ Partial Public Class Form1
         mnitalijanski.Checked = False
         mnslovenski.Checked = False
 
-        ' Slovenian is tested first, and German, French, Dutch and Italian follow as ElseIf. Only
-        ' the first matching test runs, so each language index must appear in exactly one
-        ' condition.
-        If jezik = 6 Then 'Slo
+        If jezik = JEZIK_SLO Then
 
-            ' The ampersand marks the Alt access key of a menu item, so "&Datoteka" opens on
-            ' Alt+D. The key letter is chosen separately for each item and language, and it
-            ' changes whenever the text changes.
             mnprogram.Text = "&Datoteka"
             mnfileopen.Text = "&Odpri datoteko parametrov"
             mnfilesave.Text = "&Shrani parametre v datoteko"
@@ -49,16 +31,10 @@ Partial Public Class Form1
             mnhelp.Text = "&Pomoč"
             mnvizitka.Text = "&Vizitka"
 
-            ' Only the two circuits and the hot water section get an outer group caption here. The
-            ' four inner groups of each section are separate controls, so each needs its own
-            ' assignment.
             gr_krog1.Text = "Krog 1"
             gr_krog2.Text = "Krog 2"
             gr_svoda.Text = "Sanitarna voda"
 
-            ' Each of the four sections gets the same four inner captions: mode, time programs,
-            ' temperatures and user functions. Adding a section means adding these four lines to
-            ' all six branches.
             gr_k1_rezim.Text = "Način delovanja"
             gr_k1_casprogram.Text = "Časovni programi"
             gr_k1_sonceluna.Text = "Temperature"
@@ -71,8 +47,6 @@ Partial Public Class Form1
 
             gr_sv_rezim.Text = "Način delovanja"
             gr_sv_casprogram.Text = "Časovni programi"
-            ' gr_sv_pipica and gr_sgc_zelene receive the same temperature caption as the
-            ' gr_k1_sonceluna and gr_k2_sonceluna groups, despite their different names.
             gr_sv_pipica.Text = "Temperature"
             gr_sv_dodatnaf.Text = "Uporabniške funkcije"
 
@@ -81,11 +55,6 @@ Partial Public Class Form1
             gr_sgc_zelene.Text = "Temperature"
             gr_sgc_dodatnaf.Text = "Uporabniške funkcije"
 
-            ' Tab pages are addressed by position, not by name, so the four captions follow the
-            ' current tab order: basic settings, parameters, statistics and recording. Reordering
-            ' or removing a page in the designer shifts every caption. A form with fewer than four
-            ' pages throws ArgumentOutOfRangeException here. The leading and trailing spaces
-            ' belong to the caption in every language.
             Tab1.TabPages.Item(0).Text = " Osnovne nastavitve "
             Tab1.TabPages.Item(1).Text = " Parametri "
             Tab1.TabPages.Item(2).Text = " Statistika "
@@ -97,9 +66,6 @@ Partial Public Class Form1
             ToolTip1.SetToolTip(rb_k1_sonce, "Delovanje po dnevni temperaturi.")
             ToolTip1.SetToolTip(rb_k1_luna, "Delovanje po nočni temperaturi.")
             ToolTip1.SetToolTip(rb_k1_izklop, "Izklop.")
-            ' vbCrLf splits the tooltip into two lines: the program name first, then the mouse
-            ' instructions. Every time program button in every language uses this same two-line
-            ' pattern.
             ToolTip1.SetToolTip(rb_k1_p1, "Prvi časovni program. " & vbCrLf & "Levi klik za izbiro programa, desni klik za urejanje programa.")
             ToolTip1.SetToolTip(rb_k1_p2, "Drugi časovni program. " & vbCrLf & "Levi klik za izbiro programa, desni klik za urejanje programa.")
             ToolTip1.SetToolTip(num_sonce1, "Želena dnevna temperatura.")
@@ -112,8 +78,6 @@ Partial Public Class Form1
             '// -------- Krog 2 -------
 
             ToolTip1.SetToolTip(rb_k2_ura, "Delovanje po časovnem programu.")
-            ' The circuit 2 block repeats circuit 1 control for control. A wording change in one
-            ' block has to be copied into the other by hand, because no shared string is used.
             ToolTip1.SetToolTip(rb_k2_sonce, "Delovanje po dnevni temperaturi.")
             ToolTip1.SetToolTip(rb_k2_luna, "Delovanje po nočni temperaturi.")
             ToolTip1.SetToolTip(rb_k2_izklop, "Izklop.")
@@ -141,8 +105,6 @@ Partial Public Class Form1
             '// -------- Sinhronizator ogrevalnih virov -------
 
             ToolTip1.SetToolTip(rb_sgc_on, "Vklop.")
-            ' This group has five program buttons, p0 to p4. Only p1 to p4 carry the two-line
-            ' click instructions, while p0 gets a single line.
             ToolTip1.SetToolTip(rb_sgc_off, "Izklop.")
             ToolTip1.SetToolTip(rb_sgc_1x, "Enkratni vklop ogrevanja sanitarne vode.")
             ToolTip1.SetToolTip(rb_sgc_pocitnice, "Počitniški način delovanja.")
@@ -159,12 +121,9 @@ Partial Public Class Form1
             ToolTip1.SetToolTip(btn_beri_status, "Beri nastavitve delovanja iz regulatorja.")
             cmd_vpisi_status.Text = "Vpiši"
             ToolTip1.SetToolTip(cmd_vpisi_status, "Vpiši nastavitve delovanja v regulator.")
-            ' These two labels get only a tooltip here. This method never changes their Text.
             ToolTip1.SetToolTip(lb_picnapaka, "Seznam opozoril.")
             ToolTip1.SetToolTip(lb_picopozorilo, "Seznam obvestil.")
 
-            ' These three buttons get translated Text. The statistics and export buttons below
-            ' only get tooltips, so this method never changes their visible face.
             btn_beri_param.Text = "Beri parametre"
             btvpisiparam.Text = "Vpisi parameter"
             btvpisiparametre.Text = "Vpiši konfiguracijo"
@@ -175,44 +134,29 @@ Partial Public Class Form1
             ToolTip1.SetToolTip(btn_stat_export, "Izvoz statistike v datoteko")
             chb_datetofile.Text = "Dodaj datum k imenu datokeke"
             chb_porttofile.Text = "Dodaj port k imenu datoteke"
-            ' Both zoom buttons share the same tooltip text in every language.
             ToolTip1.SetToolTip(btn_zoom, "Poglej celoten graf")
             ToolTip1.SetToolTip(btn_zoom_stat, "Poglej celoten graf")
 
             '// -------- Vse na strani -------
 
             ToolTip1.SetToolTip(lb_time1, "Čas v regulatorju." & vbCrLf & "Dvojni klik za sinhronizacijo s časom računalnika.")
-            ' lb_tip and lb_shemaizpis receive only their caption prefix here. Whatever follows
-            ' the colon is not touched by this method.
             lb_tip.Text = "Tip:"
             lb_shemaizpis.Text = "Hidravlična shema:"
-            ' The no-connection message is written on every call, whatever the current link state,
-            ' so switching the language replaces anything else this label was showing.
             lb_zagon.Text = "Ni povezave z regulatorjem!"
-            ' Only the checkbox caption changes here. Its Checked state stays as it was, so
-            ' switching the language does not start or stop writing to the file.
             chb_logfile.Text = "Vpiši v datoteko"
             ToolTip1.SetToolTip(btn_browselogfile, "Prebrskaj")
             ToolTip1.SetToolTip(btn_clearchart, "Počisti graf")
-            ' Columns are addressed by index 0 to 2 as name, value and default, so the grid must
-            ' already have at least three columns when this runs. The leading spaces in the header
-            ' text differ from language to language and are kept exactly as written.
             DGView1.Columns(0).HeaderText = " Ime"
             DGView1.Columns(1).HeaderText = "Vrednost"
             DGView1.Columns(2).HeaderText = "Privzeta"
-            ' The tooltip names both states in one string, so it reads correctly whether the link
-            ' is online or offline.
             ToolTip1.SetToolTip(btn_online, "Aktivna povezava / Brez povezave")
 
             '//Konec if
-        ElseIf jezik = 1 Then
+        ElseIf jezik = JEZIK_DEU Then
 
             'Nemski jezuk
 
             mnprogram.Text = "&Datei"
-            ' The German branch covers the same controls as the Slovenian one. Its assignments
-            ' come in a different order, which has no effect because each line writes an
-            ' independent property.
             mnfileopen.Text = "&Parameterdatei öffnen"
             mnfilesave.Text = "Parameterdatei &speichern"
             mnizhod.Text = "&Beenden"
@@ -223,7 +167,6 @@ Partial Public Class Form1
             mnnemski.Checked = True
 
             mnhelp.Text = "&Hilfe"
-            ' "&Über" makes Ü the access key for this item.
             mnvizitka.Text = "&Über Software zum KMS-D"
 
             gr_krog1.Text = "Heizkreis 1"
@@ -345,7 +288,7 @@ Partial Public Class Form1
             ToolTip1.SetToolTip(btn_online, "Online Modus / Offline Modus")
 
             '//Konec if
-        ElseIf jezik = 2 Then
+        ElseIf jezik = JEZIK_FRA Then
 
             'Francoski jezik
 
@@ -360,7 +303,6 @@ Partial Public Class Form1
             mnfrancoski.Checked = True
 
             mnhelp.Text = "&Aide"
-            ' "A&u" puts the access key on u, the second letter.
             mnvizitka.Text = "A&u sujet du Software zum KMS-D"
 
             gr_krog1.Text = "Circuit de chauffe 1"
@@ -484,13 +426,12 @@ Partial Public Class Form1
             ToolTip1.SetToolTip(btn_online, "Mode online / Mode offline")
 
             '// Konec if
-        ElseIf jezik = 3 Then
+        ElseIf jezik = JEZIK_NIZ Then
 
             'Nizozemski jezuk
             mnprogram.Text = "&Bestand"
             mnfileopen.Text = "&Parameterbestand openen"
             mnfilesave.Text = "&Parameterbestand opslaan"
-            ' "B&eëindigen" puts the access key on the second letter, e, not on the first.
             mnizhod.Text = "B&eëindigen"
 
             mnnastavitve.Text = "&Opties"
@@ -616,7 +557,7 @@ Partial Public Class Form1
             ToolTip1.SetToolTip(btn_online, "Online functie / Offline functie")
 
             '// Konec if
-        ElseIf jezik = 4 Then
+        ElseIf jezik = JEZIK_ITA Then
 
             'Italijanski jezik
 
@@ -752,8 +693,6 @@ Partial Public Class Form1
             'Angleski Jezik ----
 
             mnprogram.Text = "&File"
-            ' This is the only branch without a condition, which makes English the default for
-            ' every jezik value not tested above.
             mnfileopen.Text = "&Open parameter file"
             mnfilesave.Text = "&Save parameter file"
             mnizhod.Text = "&Exit"
@@ -762,9 +701,6 @@ Partial Public Class Form1
             mnjezik.Text = "&Language"
 
             mnsavesettings.Text = "&Save settings"
-            ' This item is also checked when jezik holds an unknown number, because this Else
-            ' branch has no test. The menu then shows English even though jezik is not one of the
-            ' known indexes.
             mnangleski.Checked = True
 
             mnhelp.Text = "&Help"
@@ -871,8 +807,6 @@ Partial Public Class Form1
             ToolTip1.SetToolTip(btn_berienergijo, "Read energy statistics")
             ToolTip1.SetToolTip(btn_stat_export, "Save to file")
 
-            ' Only the captions of the two filename checkboxes change, and their Checked state is
-            ' left as it was.
             chb_datetofile.Text = "Add date to filename"
             chb_porttofile.Text = "Add port to filename"
             ToolTip1.SetToolTip(btn_zoom, "Zoom all")

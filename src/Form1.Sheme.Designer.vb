@@ -1,4 +1,3 @@
-Imports System.Windows.Forms.DataVisualization.Charting
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 

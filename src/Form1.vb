@@ -1,12 +1,3 @@
-Imports System.Windows.Forms
-Imports System.Drawing.Printing
-Imports System.Runtime.InteropServices.Marshal
-Imports System.Data.Sql
-Imports System.Threading
-Imports System.Media
-Imports System.Net.Sockets
-Imports System.Runtime.InteropServices
-Imports System.ComponentModel
 Imports System.Net
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
@@ -38,10 +29,6 @@ Partial Public Class Form1
     Friend WithEvents cmb_frekv_log As System.Windows.Forms.ComboBox
     Friend WithEvents btn_stat_export As System.Windows.Forms.Button
     Friend WithEvents btn_berigorilnik As System.Windows.Forms.Button
-    ''' <summary>
-    ''' The unqualified type names here resolve through Imports System.Windows.Forms. Removing that
-    ''' import breaks these declarations.
-    ''' </summary>
     Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
     Friend WithEvents chb_datetofile As System.Windows.Forms.CheckBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -62,33 +49,18 @@ Partial Public Class Form1
     Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
     Friend WithEvents Button1 As Button
 
-    ''' <summary>
-    ''' Class fields start at 0, False or Nothing until code sets them, so the first read sees those
-    ''' values.
-    ''' </summary>
     Private port_status As Integer
     Private tip_oddaje As Integer
     Private korak_oddaje As Integer
     Private podkorak_oddaje As Integer
     Private korak_config As Integer
-    ''' <summary>
-    ''' Declared as the untyped Array class, so elements are read as Object. They need a cast before
-    ''' any string or number operation.
-    ''' </summary>
     Private comPorts As Array
-    ''' <summary>
-    ''' Short holds only -32768 to 32767. Assigning a larger Integer throws OverflowException.
-    ''' </summary>
     Private brisanje_grid As Short
     Private go_online As Short
     Private prg_vpisi As Short
     Private dan_vpisi As Short
     Private m_beri_programe As Short
     Private m_hsparam_shema As Short
-    ''' <summary>
-    ''' String fields start as Nothing, not "". Concatenating with &amp; treats Nothing as empty,
-    ''' but calling Length or Substring on it throws NullReferenceException.
-    ''' </summary>
     Private oddaja As String
     Private tcpsprejem As String
     Private tcp_modbus_in As String
@@ -126,17 +98,9 @@ Partial Public Class Form1
     Private m_beri_param_online As Integer
     Private log_buf As String()
     Private log_index As Integer
-    ''' <summary>
-    ''' Counters held in Integer. Visual Basic checks arithmetic by default, so adding 1 past
-    ''' 2,147,483,647 throws OverflowException instead of wrapping.
-    ''' </summary>
     Private stevec_no_crlr As Integer
     Private stevec_no_lrc As Integer
     Private korak_statistika As Integer
-    ''' <summary>
-    ''' A two-dimensional array. Its bounds are fixed only when it is created or ReDim'd. ReDim
-    ''' Preserve can change only the last dimension.
-    ''' </summary>
     Private stat_temp As Integer(,)
     Private oldday As Integer
     Private oldpoz As Integer
@@ -204,20 +168,12 @@ Partial Public Class Form1
     Private Const MODBUS_BLOK As Integer = 60
     Private Const MODBUS_POSKUSI As Integer = 3
 
-    ''' <summary>
-    ''' These arrays, like opis_parametra, log_buf and stat_temp, are Nothing until assigned.
-    ''' Indexing one before then throws NullReferenceException.
-    ''' </summary>
     Private sheme_wdc As String()
     Private sheme_ksf As String()
     Private maske_wdc As Short()
     Private sheme_sgc As String()
     Private sheme_wxd As String()
     Private log_frekvenca As Short()
-    ''' <summary>
-    ''' _ServerAddress is Nothing until an address is assigned, so connecting before then has no
-    ''' target.
-    ''' </summary>
     Private _Connection As TcpConnectionInfo
     Private _ServerAddress As IPAddress
 

@@ -27,19 +27,12 @@ Module globalni
     Public Const MODREG_SV_LUNA = 20
     Public Const MODREG_SV_DODATNA = 21
 
-    ''' <summary>
-    ''' Both MODREG_WARN_ERR and MODREG_JEZIK name register 29, so changing one number separates
-    ''' them.
-    ''' </summary>
     Public Const MODREG_WARN_ERR = 29
     Public Const MODREG_JEZIK = 29
     Public Const MODREG_PWM23 = 31
     Public Const MODREG_IZHODI_ROCNO = 33
     Public Const MODREG_IZHODI_REZIM = 34
     Public Const MODREG_IZHODI = 35
-    ''' <summary>
-    ''' MODREG_SIM and MODREG_SIM_TIPAL both name register 37.
-    ''' </summary>
     Public Const MODREG_SIM = 37
     Public Const MODREG_SIM_TIPAL = 37
     Public Const MODREG_T1 = 38
@@ -98,9 +91,6 @@ Module globalni
     Public usbport As Short, edit_k1_cas_partyeco As Integer
     Public geslo1 As String
 
-    ''' <summary>
-    ''' Upper bounds are inclusive, so each array holds 4001 entries, 0 to 4000.
-    ''' </summary>
     Public modbus_registri(4000) As Integer, read_modbus_registri(4000) As Integer
     Public log_napak(16, 6) As Integer, log_opozoril(16, 6) As Integer
     Public kaz_log_napak As Integer, kaz_log_opozoril As Integer
