@@ -14,7 +14,7 @@ Public Class Err_warn
         Me.Dispose()
     End Sub
     Sub izpisi_listo_napak()
-        Dim a1, zi, bw As Integer
+        Dim a1, mesec, leto As Integer
         Dim stri, zac As String
         DGV2.Visible = True
         ' kaz_log_napak points one past the newest slot, so the walk starts just below it and goes
@@ -33,11 +33,11 @@ Public Class Err_warn
                 ' The month is split across two bytes. The top 3 bits of byte 4 give its low part
                 ' and the top bit of byte 5 adds 8. For example, bytes 4 and 5 of &H6F and &H98
                 ' give day 15, month 3+8=11 and year 24.
-                zi = (log_napak(k, 4) \ 32) + (log_napak(k, 5) \ 128) * &H8                              'month
-                bw = log_napak(k, 5) And &H7F                                            'year
+                mesec = (log_napak(k, 4) \ 32) + (log_napak(k, 5) \ 128) * &H8                              'month
+                leto = log_napak(k, 5) And &H7F                                            'year
                 stri = Format(log_napak(k, 2), "00") & ":" & Format(log_napak(k, 3), "00") & "  "
 
-                stri = stri & Format(a1, "00") & "." & Format(zi, "00") & "." & Format(bw, "00")
+                stri = stri & Format(a1, "00") & "." & Format(mesec, "00") & "." & Format(leto, "00")
 
 
                 zac = ""
@@ -111,7 +111,7 @@ Public Class Err_warn
     End Sub                         'vnos listo napak
 
     Sub izpisi_listo_opozoril()
-        Dim a1, zi, bw As Integer
+        Dim a1, mesec, leto As Integer
         Dim stri, zac As String
         DGV1.Visible = True
         Dim k As Integer = kaz_log_opozoril - 1
@@ -127,11 +127,11 @@ Public Class Err_warn
                 Dim ic1 As Integer = 16
                 Dim ic2 As Integer
                 a1 = log_opozoril(k, 4) And &H1F                                              'day
-                zi = (log_opozoril(k, 4) \ 32) + (log_opozoril(k, 5) \ 128) * &H8                              'month
-                bw = log_opozoril(k, 5) And &H7F                                            'year
+                mesec = (log_opozoril(k, 4) \ 32) + (log_opozoril(k, 5) \ 128) * &H8                              'month
+                leto = log_opozoril(k, 5) And &H7F                                            'year
 
                 stri = Format(log_opozoril(k, 2), "00") & ":" & Format(log_opozoril(k, 3), "00") & "  "
-                stri = stri & Format(a1, "00") & "." & Format(zi, "00") & "." & Format(bw, "00")
+                stri = stri & Format(a1, "00") & "." & Format(mesec, "00") & "." & Format(leto, "00")
 
                 zac = ""
                 Dim okn As Integer = 0
@@ -285,29 +285,29 @@ Public Class Err_warn
     Sub nastavi_jezik()
         If maska_err_warn = 0 Then
             ' Any jezik value not listed falls back to the English title.
-            If jezik = 6 Then
+            If jezik = JEZIK_SLO Then
                 Me.Text = "Opozorila !"
-            ElseIf jezik = 1 Then
+            ElseIf jezik = JEZIK_DEU Then
                 Me.Text = "Warnungen !"
-            ElseIf jezik = 2 Then
+            ElseIf jezik = JEZIK_FRA Then
                 Me.Text = "Avertissements !"
-            ElseIf jezik = 3 Then
+            ElseIf jezik = JEZIK_NIZ Then
                 Me.Text = "Waarschuwingen !"
-            ElseIf jezik = 4 Then
+            ElseIf jezik = JEZIK_ITA Then
                 Me.Text = "Allarme !"
             Else
                 Me.Text = "Warnings !"
             End If
         Else
-            If jezik = 6 Then
+            If jezik = JEZIK_SLO Then
                 Me.Text = "Obvestila !"
-            ElseIf jezik = 1 Then
+            ElseIf jezik = JEZIK_DEU Then
                 Me.Text = "Meldungen !"
-            ElseIf jezik = 2 Then
+            ElseIf jezik = JEZIK_FRA Then
                 Me.Text = "Notifications !"
-            ElseIf jezik = 3 Then
+            ElseIf jezik = JEZIK_NIZ Then
                 Me.Text = "Meldingen !"
-            ElseIf jezik = 4 Then
+            ElseIf jezik = JEZIK_ITA Then
                 Me.Text = "Messaggio !"
             Else
                 Me.Text = "Notifications !"

@@ -34,12 +34,12 @@ Public Class Time_prog
     ''' </summary>
     Private oldday, oldtipka As Integer
     Private oldpoz As Integer = -1
-    Private tinterval, oldinterval As String
+    Private tinterval As String
     ''' <summary>
     ''' Slot column of the last handled MouseMove. Setting it to -1 forces the next move to be
     ''' processed.
     ''' </summary>
-    Private oldX As String
+    Private oldX As Integer
 
     ''' <summary>
     ''' These colours match the legend swatches lb_sr7 and Label1.
@@ -69,11 +69,7 @@ Public Class Time_prog
         ' Mono's ToolTip timer refuses the interval 0 that AutomaticDelay 0 gives AutoPopDelay.
         ToolTip2.AutoPopDelay = 5000
 
-        If globalni.usbport = 1 Then
-            Timer_start.Interval = 2500
-        Else
-            Timer_start.Interval = 2500
-        End If
+        Timer_start.Interval = 2500
         ' Overrides the designer widths, which differ per panel, so all seven bars match the
         ' bitmap width.
         pn_pon.Width = SIRINA_PRG
@@ -86,11 +82,9 @@ Public Class Time_prog
 
         Me.Cursor = Cursors.WaitCursor
         izrisi_casovno_os()
-        Me.Cursor = Cursors.WaitCursor
         ' While this timer is enabled, obnovi_program draws nothing. The first tick loads the
         ' registers and draws all bars.
         Timer_start.Enabled = True
-        Me.Cursor = Cursors.WaitCursor
 
         ' prg_editiraj 0..5 selects two programs for each of three groups, shown as P1/P2. Values
         ' of 6 and above leave the title unchanged.
@@ -114,7 +108,7 @@ Public Class Time_prog
     ''' </summary>
     Public Sub nastavi_jezik()
 
-        If (globalni.jezik = 6) Then
+        If (globalni.jezik = JEZIK_SLO) Then
             lb_pon.Text = "Ponedeljek"
             lb_tor.Text = "Torek"
             lb_sre.Text = "Sreda"
@@ -133,7 +127,7 @@ Public Class Time_prog
                 lb_nocni.Text = "- Izklopni interval"
             End If
 
-        ElseIf (globalni.jezik = 1) Then
+        ElseIf (globalni.jezik = JEZIK_DEU) Then
             lb_pon.Text = "Montag"
             lb_tor.Text = "Dienstag"
             lb_sre.Text = "Mittwoch"
@@ -150,7 +144,7 @@ Public Class Time_prog
                 lb_nocni.Text = "- Auschalt intervall"
             End If
 
-        ElseIf (globalni.jezik = 2) Then
+        ElseIf (globalni.jezik = JEZIK_FRA) Then
             lb_pon.Text = "Lundi"
             lb_tor.Text = "Mardi"
             lb_sre.Text = "Mercredi"
@@ -167,7 +161,7 @@ Public Class Time_prog
                 lb_nocni.Text = "- Intervalle d´arrêt"
             End If
 
-        ElseIf (globalni.jezik = 3) Then
+        ElseIf (globalni.jezik = JEZIK_NIZ) Then
             lb_pon.Text = "Maandag"
             lb_tor.Text = "Dinsdag"
             lb_sre.Text = "Woensdag"
@@ -185,7 +179,7 @@ Public Class Time_prog
             End If
 
 
-        ElseIf (globalni.jezik = 4) Then
+        ElseIf (globalni.jezik = JEZIK_ITA) Then
             lb_pon.Text = "Lunedi"
             lb_tor.Text = "Martedì"
             lb_sre.Text = "Mercoledì"
@@ -511,7 +505,7 @@ Public Class Time_prog
     ''' Sets (tipka 0) or clears (tipka 1) the slot at pixel poz and redraws that day.
     ''' </summary>
     Public Sub miska_event(ByVal weekday As Integer, ByVal poz As Integer, ByVal tipka As Integer)
-        Dim t, h, p As Integer
+        Dim h, p As Integer
         h = poz
         If h >= SIRINA_PROG Then
             h = SIRINA_PROG - 1
@@ -539,48 +533,48 @@ Public Class Time_prog
     End Sub
 
     Public Sub obnovi_program(ByVal edit_prg_v_tednu)
-        Dim bmp80 As New Bitmap(SIRINA_PRG, VISINA_PRG)
-        Dim g09 As Graphics = Graphics.FromImage(bmp80)
+        Dim slika As New Bitmap(SIRINA_PRG, VISINA_PRG)
+        Dim g As Graphics = Graphics.FromImage(slika)
         Dim x, y, a As Integer
 
         ' Skips drawing until the register load has run. Edits made before then are overwritten by
         ' izpisi_program.
-        If Timer_start.Enabled Then g09.Dispose() : bmp80.Dispose() : Exit Sub
+        If Timer_start.Enabled Then g.Dispose() : slika.Dispose() : Exit Sub
         For x = 0 To 11
             For y = 0 To 7
                 a = (globalni.edit_prg(edit_prg_v_tednu, x) And 2 ^ y)
                 If a > 0 Then
                     ' Bit 0 of byte x is the earliest of its eight slots. The height of 18 px
                     ' stays inside the 3D border.
-                    g09.FillRectangle(BrushRed, ((x * 8) + y) * KORAK_CAS_OS2, 0, KORAK_CAS_OS2, VISINA_PRG - 4)
+                    g.FillRectangle(BrushRed, ((x * 8) + y) * KORAK_CAS_OS2, 0, KORAK_CAS_OS2, VISINA_PRG - 4)
                 Else
-                    g09.FillRectangle(BrushWhite, ((x * 8) + y) * KORAK_CAS_OS2, 0, KORAK_CAS_OS2, VISINA_PRG - 4)
+                    g.FillRectangle(BrushWhite, ((x * 8) + y) * KORAK_CAS_OS2, 0, KORAK_CAS_OS2, VISINA_PRG - 4)
                 End If
             Next
         Next
-        g09.Dispose()
+        g.Dispose()
 
         If edit_prg_v_tednu = 0 Then
             pn_pon.BackgroundImage?.Dispose()
-            pn_pon.BackgroundImage = bmp80
+            pn_pon.BackgroundImage = slika
         ElseIf edit_prg_v_tednu = 1 Then
             pn_tor.BackgroundImage?.Dispose()
-            pn_tor.BackgroundImage = bmp80
+            pn_tor.BackgroundImage = slika
         ElseIf edit_prg_v_tednu = 2 Then
             pn_sre.BackgroundImage?.Dispose()
-            pn_sre.BackgroundImage = bmp80
+            pn_sre.BackgroundImage = slika
         ElseIf edit_prg_v_tednu = 3 Then
             pn_cet.BackgroundImage?.Dispose()
-            pn_cet.BackgroundImage = bmp80
+            pn_cet.BackgroundImage = slika
         ElseIf edit_prg_v_tednu = 4 Then
             pn_pet.BackgroundImage?.Dispose()
-            pn_pet.BackgroundImage = bmp80
+            pn_pet.BackgroundImage = slika
         ElseIf edit_prg_v_tednu = 5 Then
             pn_sob.BackgroundImage?.Dispose()
-            pn_sob.BackgroundImage = bmp80
+            pn_sob.BackgroundImage = slika
         Else
             pn_ned.BackgroundImage?.Dispose()
-            pn_ned.BackgroundImage = bmp80
+            pn_ned.BackgroundImage = slika
         End If
     End Sub
 
@@ -589,11 +583,10 @@ Public Class Time_prog
     ''' short ticks on quarters.
     ''' </summary>
     Public Sub izrisi_casovno_os()
-        Dim bmp80 As New Bitmap(SIRINA_CAS_OS, pn_pon_cas.Height)
-        Dim shrani80 As New SolidBrush(Color.Green)
-        Dim g09 As Graphics = Graphics.FromImage(bmp80)
+        Dim slika As New Bitmap(SIRINA_CAS_OS, pn_pon_cas.Height)
+        Dim g As Graphics = Graphics.FromImage(slika)
         Dim fn As Font = New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Point)
-        g09.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
+        g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
         Dim velik, i As Int16
         ' Ticks start 8 px in, to line up with slot edges in the bars below, which sit 7 px
         ' further right.
@@ -601,12 +594,12 @@ Public Class Time_prog
         ' The loop is inclusive to 96 so the 24:00 tick and label are drawn.
         For i = 0 To 96
             If (i Mod 4 = 0) Then
-                g09.DrawLine(Pens.Black, i * KORAK_CAS_OS2 + velik, 0, i * KORAK_CAS_OS2 + velik, KORAK_CAS_OS2 + 2)
-                g09.DrawString(i \ 4, fn, Brushes.Black, i * KORAK_CAS_OS2 + velik - 6, 10)
+                g.DrawLine(Pens.Black, i * KORAK_CAS_OS2 + velik, 0, i * KORAK_CAS_OS2 + velik, KORAK_CAS_OS2 + 2)
+                g.DrawString(i \ 4, fn, Brushes.Black, i * KORAK_CAS_OS2 + velik - 6, 10)
             ElseIf (i Mod 2 = 0) Then
-                g09.DrawLine(Pens.Black, i * KORAK_CAS_OS2 + velik, 0, i * KORAK_CAS_OS2 + velik, KORAK_CAS_OS2)
+                g.DrawLine(Pens.Black, i * KORAK_CAS_OS2 + velik, 0, i * KORAK_CAS_OS2 + velik, KORAK_CAS_OS2)
             Else
-                g09.DrawLine(Pens.Black, i * KORAK_CAS_OS2 + velik, 0, i * KORAK_CAS_OS2 + velik, 4)
+                g.DrawLine(Pens.Black, i * KORAK_CAS_OS2 + velik, 0, i * KORAK_CAS_OS2 + velik, 4)
             End If
         Next
         pn_pon_cas.Width = SIRINA_CAS_OS
@@ -616,18 +609,17 @@ Public Class Time_prog
         pn_pet_cas.Width = SIRINA_CAS_OS
         pn_sob_cas.Width = SIRINA_CAS_OS
         pn_ned_cas.Width = SIRINA_CAS_OS
-        g09.Dispose()
+        g.Dispose()
         fn.Dispose()
-        shrani80.Dispose()
 
         ' All seven panels share this one bitmap instance.
-        pn_pon_cas.BackgroundImage = bmp80
-        pn_tor_cas.BackgroundImage = bmp80
-        pn_sre_cas.BackgroundImage = bmp80
-        pn_cet_cas.BackgroundImage = bmp80
-        pn_pet_cas.BackgroundImage = bmp80
-        pn_sob_cas.BackgroundImage = bmp80
-        pn_ned_cas.BackgroundImage = bmp80
+        pn_pon_cas.BackgroundImage = slika
+        pn_tor_cas.BackgroundImage = slika
+        pn_sre_cas.BackgroundImage = slika
+        pn_cet_cas.BackgroundImage = slika
+        pn_pet_cas.BackgroundImage = slika
+        pn_sob_cas.BackgroundImage = slika
+        pn_ned_cas.BackgroundImage = slika
 
     End Sub
 
