@@ -52,8 +52,6 @@ Public Class Dod_funkcija
                 End If
                 modbus_registri(MODREG_K2_DOD_TEMP) = num_dodatna.Value * 10
 
-            Else
-
             End If
 
 
@@ -158,8 +156,6 @@ Public Class Dod_funkcija
 
                     End If
 
-
-                Else
 
                 End If
 
