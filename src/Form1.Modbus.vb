@@ -46,7 +46,7 @@ Partial Public Class Form1
     Private Sub osvezi_porte()
         Dim porti = IO.Ports.SerialPort.GetPortNames()
         Array.Sort(porti)
-        If comPorts IsNot Nothing AndAlso String.Join(",", porti) = String.Join(",", CType(comPorts, String())) Then Exit Sub
+        If comPorts IsNot Nothing AndAlso String.Join(",", porti) = String.Join(",", comPorts) Then Exit Sub
         comPorts = porti
         ComboPorts.Items.Clear()
         ComboPorts.Items.AddRange(porti)

@@ -54,7 +54,7 @@ Partial Public Class Form1
     Private korak_oddaje As Integer
     Private podkorak_oddaje As Integer
     Private korak_config As Integer
-    Private comPorts As Array
+    Private comPorts As String()
     Private brisanje_grid As Short
     Private go_online As Short
     Private prg_vpisi As Short

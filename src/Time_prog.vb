@@ -441,7 +441,7 @@ Public Class Time_prog
     ''' slots 28..71 set and cursor at slot 40 gives "7:00 - 18:00", then "    10:00" on the next
     ''' line.
     ''' </summary>
-    Public Sub pripravi_interval(ByVal xdan, ByVal poz)
+    Public Sub pripravi_interval(ByVal xdan As Integer, ByVal poz As Integer)
         Dim a, b, od, s As Integer
         Dim ts As String
         Dim btemp As Integer
@@ -532,7 +532,7 @@ Public Class Time_prog
         End If
     End Sub
 
-    Public Sub obnovi_program(ByVal edit_prg_v_tednu)
+    Public Sub obnovi_program(ByVal edit_prg_v_tednu As Integer)
         Dim slika As New Bitmap(SIRINA_PRG, VISINA_PRG)
         Dim g As Graphics = Graphics.FromImage(slika)
         Dim x, y, a As Integer
