@@ -112,9 +112,8 @@ Partial Public Class Form1
     Private m_beri_uro As Boolean
 
     ''' <summary>
-    ''' Each value from 1 to 131072 is a distinct power of two, so each takes its own bit of one
-    ''' Integer. A new flag must use a bit no other flag uses, for example 262144, and stay below
-    ''' 2^31 to fit in an Integer.
+    ''' Each value is a distinct power of two, so each takes its own bit of one Integer (BERI_TIP,
+    ''' below, takes the next one, 262144).
     ''' </summary>
     Private Const BERI_STATUS As Integer = 1
     Private Const VPIS_K1_ONLINE As Integer = 2
