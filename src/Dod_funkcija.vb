@@ -193,10 +193,7 @@ Public Class Dod_funkcija
                         End If
                         cal_pocitnice.Visible = False
                     Else
-                        ' The year is not stored, so the month/day value is placed in the current
-                        ' year, or in the next one once that day has passed.
-                        datum_pocitnic = New DateTime(datum.Year, modbus_registri(MODREG_K1_DOD_CAS) \ 256, modbus_registri(MODREG_K1_DOD_CAS) Mod 256, 0, 0, 0)
-                        If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
+                        datum_pocitnic = konec_pocitnic(datum.Year, modbus_registri(MODREG_K1_DOD_CAS))
                         datumx = datum_pocitnic
                         If IsDate(datumx) Then
                             cal_pocitnice.SetDate(datumx)
@@ -234,8 +231,7 @@ Public Class Dod_funkcija
                 dtp_caspartieco.Visible = False
                 lb_st1.Visible = False
                 If (modbus_registri(MODREG_K1_DODATNA) = 2) Then
-                    datum_pocitnic = New DateTime(datum.Year, modbus_registri(MODREG_K1_DOD_CAS) \ 256, modbus_registri(MODREG_K1_DOD_CAS) Mod 256, 0, 0, 0)
-                    If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
+                    datum_pocitnic = konec_pocitnic(datum.Year, modbus_registri(MODREG_K1_DOD_CAS))
                     datumx = datum_pocitnic
                     If IsDate(datumx) Then
                         cal_pocitnice.SetDate(datumx)
@@ -267,8 +263,7 @@ Public Class Dod_funkcija
                     End If
                     cal_pocitnice.Visible = False
                 Else
-                    datum_pocitnic = New DateTime(datum.Year, modbus_registri(MODREG_K2_DOD_CAS) \ 256, modbus_registri(MODREG_K2_DOD_CAS) Mod 256, 0, 0, 0)
-                    If datum_pocitnic < cal_pocitnice.MinDate Then datum_pocitnic = DateAdd(DateInterval.Year, 1, datum_pocitnic)
+                    datum_pocitnic = konec_pocitnic(datum.Year, modbus_registri(MODREG_K2_DOD_CAS))
                     datumx = datum_pocitnic
                     If IsDate(datumx) Then
                         cal_pocitnice.SetDate(datumx)
@@ -317,6 +312,15 @@ Public Class Dod_funkcija
         End If
     End Sub
 
+
+    ''' <summary>
+    ''' The holiday end stored as month*256 + day, without the year, placed in the year leto, or in
+    ''' the next one once that day has passed.
+    ''' </summary>
+    Private Function konec_pocitnic(ByVal leto As Integer, ByVal vrednost As Integer) As Date
+        konec_pocitnic = New DateTime(leto, vrednost \ 256, vrednost Mod 256, 0, 0, 0)
+        If konec_pocitnic < cal_pocitnice.MinDate Then konec_pocitnic = DateAdd(DateInterval.Year, 1, konec_pocitnic)
+    End Function
 
     Private Sub dtp_caspartieco_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtp_caspartieco.ValueChanged
 
